@@ -1,0 +1,820 @@
+Option Strict Off
+Option Explicit On
+Partial Class Form9
+	Inherits System.Windows.Forms.Form
+#Region "Windows のフォーム デザイナで生成されたコード "
+	''' <summary>
+	''' Keystroke filter for one numeric field. Digits, '-', '.' and control characters reach the
+	''' box, and any other character beeps and is dropped. Every TextNN_KeyPress handler in this
+	''' class repeats this body, so a change to the allowed set must be copied into each one to keep
+	''' the fields consistent.
+	''' </summary>
+	Private Sub Text80_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		' KeyAscii = 0 is used below as the "rejected" marker, set by the range test and read by
+		' the Handled check.
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		' The three tests reject 32-44 (space through ','), 47 ('/') and every code above 57
+		' ('9'), which includes all letters. Only 45 '-', 46 '.', the digits 48-57 and codes under
+		' 32 are kept. For example, '+' is 43 and beeps, '.' is 46 and passes, and 'A' is 65 and
+		' beeps. Codes under 32 pass so that Backspace (8) still deletes and Ctrl+V (22) still
+		' reaches the box. Pasted text never raises KeyPress for its characters, so it is not
+		' checked here. Each key is judged alone, so the position and count of '-' and '.' are not
+		' checked: "1-2..3" can be typed.
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		' Writes the code back. A kept key is unchanged, and a rejected one becomes Chr(0).
+		eventArgs.KeyChar = Chr(KeyAscii)
+		' Setting Handled is what keeps the TextBox from inserting a rejected character. A key
+		' whose code is already 0 is swallowed the same way, but without the beep.
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text11_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text12_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text13_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text14_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text15_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text16_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text17_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text18_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text19_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text20_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text21_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text22_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text23_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text24_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text25_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text26_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text27_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text28_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text29_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text30_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text31_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text32_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text33_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text34_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text35_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text36_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text36.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text37_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text37.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text38_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text38.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text39_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text39.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text40_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text40.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text81_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text82_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text83_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text84_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text85_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text86_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text87_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text88_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text88.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text89_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text89.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text90_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text90.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text91_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text91.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text92_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text92.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text93_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text93.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text94_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text94.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text95_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text95.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text96_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text96.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text97_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text97.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text98_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text98.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text99_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text99.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text100_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text100.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text101_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text101.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text102_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text102.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text103_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text103.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text104_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text104.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text105_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text105.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+	''' <summary>
+	''' Same key filter as Text80_KeyPress.
+	''' </summary>
+	Private Sub Text106_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text106.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+			Beep()
+			KeyAscii = 0
+		End If
+		eventArgs.KeyChar = Chr(KeyAscii)
+		If KeyAscii = 0 Then
+			eventArgs.Handled = True
+		End If
+	End Sub
+#End Region
+End Class

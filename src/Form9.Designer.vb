@@ -1,0 +1,51 @@
+Partial Class Form9
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Text88 As System.Windows.Forms.TextBox
+    Public WithEvents Text89 As System.Windows.Forms.TextBox
+    Public WithEvents Text90 As System.Windows.Forms.TextBox
+    Public WithEvents Text91 As System.Windows.Forms.TextBox
+    Public WithEvents Text92 As System.Windows.Forms.TextBox
+    Public WithEvents Text93 As System.Windows.Forms.TextBox
+    Public WithEvents Text94 As System.Windows.Forms.TextBox
+    Public WithEvents Text95 As System.Windows.Forms.TextBox
+    Public WithEvents Text96 As System.Windows.Forms.TextBox
+    Public WithEvents Text97 As System.Windows.Forms.TextBox
+    Public WithEvents Text98 As System.Windows.Forms.TextBox
+    Public WithEvents Text99 As System.Windows.Forms.TextBox
+    Public WithEvents Text100 As System.Windows.Forms.TextBox
+    Public WithEvents Text101 As System.Windows.Forms.TextBox
+    Public WithEvents Text102 As System.Windows.Forms.TextBox
+    Public WithEvents Text103 As System.Windows.Forms.TextBox
+    Public WithEvents Text104 As System.Windows.Forms.TextBox
+    Public WithEvents Text105 As System.Windows.Forms.TextBox
+    Public WithEvents Text106 As System.Windows.Forms.TextBox
+    Public WithEvents Text107 As System.Windows.Forms.TextBox
+    Public WithEvents Text108 As System.Windows.Forms.TextBox
+    Public WithEvents Text109 As System.Windows.Forms.TextBox
+    Public WithEvents Text110 As System.Windows.Forms.TextBox
+    Public WithEvents Text111 As System.Windows.Forms.TextBox
+    Public WithEvents Text112 As System.Windows.Forms.TextBox
+    Public WithEvents Text113 As System.Windows.Forms.TextBox
+    Public WithEvents Text114 As System.Windows.Forms.TextBox
+    Public WithEvents Text115 As System.Windows.Forms.TextBox
+    Public WithEvents Text116 As System.Windows.Forms.TextBox
+    Public WithEvents Text117 As System.Windows.Forms.TextBox
+    Public WithEvents Text118 As System.Windows.Forms.TextBox
+    Public WithEvents Text119 As System.Windows.Forms.TextBox
+    Public WithEvents Text120 As System.Windows.Forms.TextBox
+    Public WithEvents Text121 As System.Windows.Forms.TextBox
+    Public WithEvents Text122 As System.Windows.Forms.TextBox
+    Public WithEvents Text123 As System.Windows.Forms.TextBox
+    Public WithEvents Text124 As System.Windows.Forms.TextBox
+    Public WithEvents Text125 As System.Windows.Forms.TextBox
+    Public WithEvents Text126 As System.Windows.Forms.TextBox
+    Public WithEvents Text127 As System.Windows.Forms.TextBox
+    Public WithEvents Text128 As System.Windows.Forms.TextBox
+    Public WithEvents Text129 As System.Windows.Forms.TextBox
+    Public WithEvents Text130 As System.Windows.Forms.TextBox
+    Public WithEvents Text131 As System.Windows.Forms.TextBox
+    Public WithEvents Text132 As System.Windows.Forms.TextBox
+    Public WithEvents Text133 As System.Windows.Forms.TextBox
+    Public WithEvents Text134 As System.Windows.Forms.TextBox
+End Class
