@@ -31,8 +31,6 @@ Module Module1
     Public r_cd As Short
     Public Const INI_file As String = "klog.ini"
 
-    Private Declare Function GetPrivateProfileString Lib "KERNEL32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
-    Private Declare Function WritePrivateProfileString Lib "KERNEL32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
 
     Public strMyPrinter As String = ""
     ''' <summary>
@@ -360,6 +358,88 @@ Module Module1
         ' WritePrivateProfileString returns nonzero on success, so True means the value was
         ' written.
         SetINIValue = (lngResult <> 0)
+    End Function
+
+    '印刷レイアウト読み込み
+    Public Sub layout_read()
+        ' Reads the card layout that Form8 and Form9 save to klog.ini into the fields print_proc
+        ' uses, so a card printed after a restart keeps the saved layout. A missing key leaves
+        ' its positions 0, which Locate skips.
+        Dim f() As String
+
+        f = layout_split("CALL", 4) : INF_CALL_GYOU = Val(f(0)) : INF_CALL_COL = Val(f(1)) : INF_CALL_POINT = Val(f(2)) : INF_CALL = f(3)
+        f = layout_split("ZIP", 4) : INF_ZIP_GYOU = Val(f(0)) : INF_ZIP_COL = Val(f(1)) : INF_ZIP_POINT = Val(f(2)) : INF_ZIP = f(3)
+        f = layout_split("ADR1", 4) : INF_ADR1_GYOU = Val(f(0)) : INF_ADR1_COL = Val(f(1)) : INF_ADR1_POINT = Val(f(2)) : INF_ADR1 = f(3)
+        f = layout_split("ADR2", 4) : INF_ADR2_GYOU = Val(f(0)) : INF_ADR2_COL = Val(f(1)) : INF_ADR2_POINT = Val(f(2)) : INF_ADR2 = f(3)
+        f = layout_split("NAME", 4) : INF_NAME_GYOU = Val(f(0)) : INF_NAME_COL = Val(f(1)) : INF_NAME_POINT = Val(f(2)) : INF_NAME = f(3)
+        f = layout_split("RIG", 4) : INF_RIG_GYOU = Val(f(0)) : INF_RIG_COL = Val(f(1)) : INF_RIG_POINT = Val(f(2)) : INF_RIG = f(3)
+        f = layout_split("ANT1", 4) : INF_ANT1_GYOU = Val(f(0)) : INF_ANT1_COL = Val(f(1)) : INF_ANT1_POINT = Val(f(2)) : INF_ANT1 = f(3)
+        f = layout_split("ANT2", 4) : INF_ANT2_GYOU = Val(f(0)) : INF_ANT2_COL = Val(f(1)) : INF_ANT2_POINT = Val(f(2)) : INF_ANT2 = f(3)
+        f = layout_split("RMKS1", 4) : INF_RMKS1_GYOU = Val(f(0)) : INF_RMKS1_COL = Val(f(1)) : INF_RMKS1_POINT = Val(f(2)) : INF_RMKS1 = f(3)
+        f = layout_split("RMKS2", 4) : INF_RMKS2_GYOU = Val(f(0)) : INF_RMKS2_COL = Val(f(1)) : INF_RMKS2_POINT = Val(f(2)) : INF_RMKS2 = f(3)
+
+        f = layout_split("Y_CALL", 3) : YOU_CALL_GYOU = Val(f(0)) : YOU_CALL_COL = Val(f(1)) : YOU_CALL_POINT = Val(f(2))
+        f = layout_split("Y_YMD", 3) : YOU_YMD_GYOU = Val(f(0)) : YOU_YMD_COL = Val(f(1)) : YOU_YMD_POINT = Val(f(2))
+        f = layout_split("Y_ST", 3) : YOU_ST_GYOU = Val(f(0)) : YOU_ST_COL = Val(f(1)) : YOU_ST_POINT = Val(f(2))
+        f = layout_split("Y_QRA", 3) : YOU_QRA_GYOU = Val(f(0)) : YOU_QRA_COL = Val(f(1)) : YOU_QRA_POINT = Val(f(2))
+        f = layout_split("Y_QTH", 3) : YOU_QTH_GYOU = Val(f(0)) : YOU_QTH_COL = Val(f(1)) : YOU_QTH_POINT = Val(f(2))
+        f = layout_split("Y_SAT", 3) : YOU_SAT_GYOU = Val(f(0)) : YOU_SAT_COL = Val(f(1)) : YOU_SAT_POINT = Val(f(2))
+        f = layout_split("Y_SEND_FREQ", 3) : YOU_SEND_FREQ_GYOU = Val(f(0)) : YOU_SEND_FREQ_COL = Val(f(1)) : YOU_SEND_FREQ_POINT = Val(f(2))
+        f = layout_split("Y_SEND_TYPE", 3) : YOU_SEND_TYPE_GYOU = Val(f(0)) : YOU_SEND_TYPE_COL = Val(f(1)) : YOU_SEND_TYPE_POINT = Val(f(2))
+        f = layout_split("Y_RECIVE_FREQ", 3) : YOU_RECIVE_FREQ_GYOU = Val(f(0)) : YOU_RECIVE_FREQ_COL = Val(f(1)) : YOU_RECIVE_FREQ_POINT = Val(f(2))
+        f = layout_split("Y_RECIVE_TYPE", 3) : YOU_RECIVE_TYPE_GYOU = Val(f(0)) : YOU_RECIVE_TYPE_COL = Val(f(1)) : YOU_RECIVE_TYPE_POINT = Val(f(2))
+        f = layout_split("Y_S_RST", 3) : YOU_S_RST_GYOU = Val(f(0)) : YOU_S_RST_COL = Val(f(1)) : YOU_S_RST_POINT = Val(f(2))
+        f = layout_split("Y_POWER", 3) : YOU_POWER_GYOU = Val(f(0)) : YOU_POWER_COL = Val(f(1)) : YOU_POWER_POINT = Val(f(2))
+        f = layout_split("Y_BIKOU", 3) : YOU_BIKOU_GYOU = Val(f(0)) : YOU_BIKOU_COL = Val(f(1)) : YOU_BIKOU_POINT = Val(f(2))
+        f = layout_split("Y_NO", 3) : YOU_NO_GYOU = Val(f(0)) : YOU_NO_COL = Val(f(1)) : YOU_NO_POINT = Val(f(2))
+
+        f = layout_split("TXT1", 4) : TMP_TXT1_GYOU = Val(f(0)) : TMP_TXT1_COL = Val(f(1)) : TMP_TXT1_POINT = Val(f(2)) : TMP_TXT1_TXT = f(3)
+        f = layout_split("TXT2", 4) : TMP_TXT2_GYOU = Val(f(0)) : TMP_TXT2_COL = Val(f(1)) : TMP_TXT2_POINT = Val(f(2)) : TMP_TXT2_TXT = f(3)
+        f = layout_split("TXT3", 4) : TMP_TXT3_GYOU = Val(f(0)) : TMP_TXT3_COL = Val(f(1)) : TMP_TXT3_POINT = Val(f(2)) : TMP_TXT3_TXT = f(3)
+        f = layout_split("TXT4", 4) : TMP_TXT4_GYOU = Val(f(0)) : TMP_TXT4_COL = Val(f(1)) : TMP_TXT4_POINT = Val(f(2)) : TMP_TXT4_TXT = f(3)
+        f = layout_split("TXT5", 4) : TMP_TXT5_GYOU = Val(f(0)) : TMP_TXT5_COL = Val(f(1)) : TMP_TXT5_POINT = Val(f(2)) : TMP_TXT5_TXT = f(3)
+        f = layout_split("TXT6", 4) : TMP_TXT6_GYOU = Val(f(0)) : TMP_TXT6_COL = Val(f(1)) : TMP_TXT6_POINT = Val(f(2)) : TMP_TXT6_TXT = f(3)
+        f = layout_split("TXT7", 4) : TMP_TXT7_GYOU = Val(f(0)) : TMP_TXT7_COL = Val(f(1)) : TMP_TXT7_POINT = Val(f(2)) : TMP_TXT7_TXT = f(3)
+        f = layout_split("TXT8", 4) : TMP_TXT8_GYOU = Val(f(0)) : TMP_TXT8_COL = Val(f(1)) : TMP_TXT8_POINT = Val(f(2)) : TMP_TXT8_TXT = f(3)
+        f = layout_split("TXT9", 4) : TMP_TXT9_GYOU = Val(f(0)) : TMP_TXT9_COL = Val(f(1)) : TMP_TXT9_POINT = Val(f(2)) : TMP_TXT9_TXT = f(3)
+        f = layout_split("TXT10", 4) : TMP_TXT10_GYOU = Val(f(0)) : TMP_TXT10_COL = Val(f(1)) : TMP_TXT10_POINT = Val(f(2)) : TMP_TXT10_TXT = f(3)
+
+        f = layout_split("LINE1", 5) : LINE1_S_GYOU = Val(f(0)) : LINE1_S_COL = Val(f(1)) : LINE1_E_GYOU = Val(f(2)) : LINE1_E_COL = Val(f(3)) : LINE1_T = Val(f(4))
+        f = layout_split("LINE2", 5) : LINE2_S_GYOU = Val(f(0)) : LINE2_S_COL = Val(f(1)) : LINE2_E_GYOU = Val(f(2)) : LINE2_E_COL = Val(f(3)) : LINE2_T = Val(f(4))
+        f = layout_split("LINE3", 5) : LINE3_S_GYOU = Val(f(0)) : LINE3_S_COL = Val(f(1)) : LINE3_E_GYOU = Val(f(2)) : LINE3_E_COL = Val(f(3)) : LINE3_T = Val(f(4))
+        f = layout_split("LINE4", 5) : LINE4_S_GYOU = Val(f(0)) : LINE4_S_COL = Val(f(1)) : LINE4_E_GYOU = Val(f(2)) : LINE4_E_COL = Val(f(3)) : LINE4_T = Val(f(4))
+        f = layout_split("LINE5", 5) : LINE5_S_GYOU = Val(f(0)) : LINE5_S_COL = Val(f(1)) : LINE5_E_GYOU = Val(f(2)) : LINE5_E_COL = Val(f(3)) : LINE5_T = Val(f(4))
+        f = layout_split("LINE6", 5) : LINE6_S_GYOU = Val(f(0)) : LINE6_S_COL = Val(f(1)) : LINE6_E_GYOU = Val(f(2)) : LINE6_E_COL = Val(f(3)) : LINE6_T = Val(f(4))
+        f = layout_split("LINE7", 5) : LINE7_S_GYOU = Val(f(0)) : LINE7_S_COL = Val(f(1)) : LINE7_E_GYOU = Val(f(2)) : LINE7_E_COL = Val(f(3)) : LINE7_T = Val(f(4))
+        f = layout_split("LINE8", 5) : LINE8_S_GYOU = Val(f(0)) : LINE8_S_COL = Val(f(1)) : LINE8_E_GYOU = Val(f(2)) : LINE8_E_COL = Val(f(3)) : LINE8_T = Val(f(4))
+        f = layout_split("LINE9", 5) : LINE9_S_GYOU = Val(f(0)) : LINE9_S_COL = Val(f(1)) : LINE9_E_GYOU = Val(f(2)) : LINE9_E_COL = Val(f(3)) : LINE9_T = Val(f(4))
+        f = layout_split("LINE10", 5) : LINE10_S_GYOU = Val(f(0)) : LINE10_S_COL = Val(f(1)) : LINE10_E_GYOU = Val(f(2)) : LINE10_E_COL = Val(f(3)) : LINE10_T = Val(f(4))
+        f = layout_split("LINE11", 5) : LINE11_S_GYOU = Val(f(0)) : LINE11_S_COL = Val(f(1)) : LINE11_E_GYOU = Val(f(2)) : LINE11_E_COL = Val(f(3)) : LINE11_T = Val(f(4))
+        f = layout_split("LINE12", 5) : LINE12_S_GYOU = Val(f(0)) : LINE12_S_COL = Val(f(1)) : LINE12_E_GYOU = Val(f(2)) : LINE12_E_COL = Val(f(3)) : LINE12_T = Val(f(4))
+        f = layout_split("LINE13", 5) : LINE13_S_GYOU = Val(f(0)) : LINE13_S_COL = Val(f(1)) : LINE13_E_GYOU = Val(f(2)) : LINE13_E_COL = Val(f(3)) : LINE13_T = Val(f(4))
+        f = layout_split("LINE14", 5) : LINE14_S_GYOU = Val(f(0)) : LINE14_S_COL = Val(f(1)) : LINE14_E_GYOU = Val(f(2)) : LINE14_E_COL = Val(f(3)) : LINE14_T = Val(f(4))
+        f = layout_split("LINE15", 5) : LINE15_S_GYOU = Val(f(0)) : LINE15_S_COL = Val(f(1)) : LINE15_E_GYOU = Val(f(2)) : LINE15_E_COL = Val(f(3)) : LINE15_T = Val(f(4))
+
+        ' The defaults are those of Form8_Load.
+        INF_KEISEN = GetINIValue("KEISEN", "INFOMATION", My.Application.Info.DirectoryPath & "\klog.ini")
+        If INF_KEISEN = "ERROR" Then INF_KEISEN = "0"
+        INF_PRINT = GetINIValue("PRINT", "INFOMATION", My.Application.Info.DirectoryPath & "\klog.ini")
+        If INF_PRINT = "ERROR" Then INF_PRINT = "0"
+        INF_FONT = GetINIValue("FONT", "INFOMATION", My.Application.Info.DirectoryPath & "\klog.ini")
+        If INF_FONT = "ERROR" Then INF_FONT = "ＭＳ 明朝"
+        INF_NO = GetINIValue("NO", "INFOMATION", My.Application.Info.DirectoryPath & "\klog.ini")
+        If INF_NO = "ERROR" Then INF_NO = ""
+    End Sub
+
+    ' Splits a comma-separated INFOMATION key into cnt fields; the last keeps any further commas.
+    Private Function layout_split(ByRef KEY As String, ByVal cnt As Short) As String()
+        Dim buf As String
+        Dim f() As String
+        buf = GetINIValue(KEY, "INFOMATION", My.Application.Info.DirectoryPath & "\klog.ini")
+        If buf = "ERROR" Then buf = ""
+        f = Split(buf, ",", cnt)
+        ReDim Preserve f(cnt - 1)
+        layout_split = f
     End Function
 
     'CSVの項目数取得

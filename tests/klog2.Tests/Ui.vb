@@ -1,0 +1,34 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program as a user would: files beside the program, then the main window.
+''' </summary>
+Module Ui
+    Public ReadOnly AppDir As String = Path.GetDirectoryName(GetType(klog2.Form1).Assembly.Location)
+
+    Public ReadOnly Property Forms() As klog2.My.MyProject.MyForms
+        Get
+            Return klog2.My.MyProject.Forms
+        End Get
+    End Property
+
+    ' Closes every screen, lays klog.csv and klog.ini (Nothing leaves the file out) beside the
+    ' program, removes earlier page images, and opens the main window.
+    Public Function Start(ByVal csv As String, Optional ByVal ini As String = Nothing) As klog2.Form1
+        For Each p In GetType(klog2.My.MyProject.MyForms).GetProperties()
+            p.SetValue(Forms, Nothing)
+        Next
+        For Each f In Directory.GetFiles(AppDir, "klog*.*").Concat(Directory.GetFiles(AppDir, "QSL_*.png"))
+            If Not f.EndsWith(".config") Then File.Delete(f)
+        Next
+        If csv IsNot Nothing Then File.WriteAllText(Path.Combine(AppDir, "klog.csv"), csv)
+        If ini IsNot Nothing Then File.WriteAllText(Path.Combine(AppDir, "klog.ini"), ini)
+        Forms.Form1.Show()
+        Application.DoEvents()
+        Return Forms.Form1
+    End Function
+
+    Public Function Row(ByVal item As ListViewItem) As String
+        Return String.Join("|", item.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
+    End Function
+End Module
