@@ -8,11 +8,13 @@
 	Public WithEvents Command1 As System.Windows.Forms.Button
 	Public WithEvents Command2 As System.Windows.Forms.Button
 	Public WithEvents Command3 As System.Windows.Forms.Button
+	Public WithEvents Command4 As System.Windows.Forms.Button
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.List1 = New System.Windows.Forms.ListBox
 		Me.Command1 = New System.Windows.Forms.Button
 		Me.Command2 = New System.Windows.Forms.Button
 		Me.Command3 = New System.Windows.Forms.Button
+		Me.Command4 = New System.Windows.Forms.Button
 		Me.SuspendLayout()
 		'
 		'List1
@@ -46,6 +48,14 @@
 		Me.Command3.TabIndex = 3
 		Me.Command3.Text = "ＱＳＬ印刷"
 		'
+		'Command4
+		'
+		Me.Command4.Location = New System.Drawing.Point(580, 116)
+		Me.Command4.Name = "Command4"
+		Me.Command4.Size = New System.Drawing.Size(120, 28)
+		Me.Command4.TabIndex = 4
+		Me.Command4.Text = "ログ入力"
+		'
 		'Form1
 		'
 		Me.ClientSize = New System.Drawing.Size(712, 300)
@@ -53,6 +63,7 @@
 		Me.Controls.Add(Me.Command1)
 		Me.Controls.Add(Me.Command2)
 		Me.Controls.Add(Me.Command3)
+		Me.Controls.Add(Me.Command4)
 		Me.Name = "Form1"
 		Me.Text = "klog"
 		Me.ResumeLayout(False)

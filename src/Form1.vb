@@ -35,4 +35,10 @@ Friend Class Form1
 	Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
 		Form6.Show()
 	End Sub
+
+	Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command4.Click
+		' Form10 shows this window again when it closes.
+		Me.Visible = False
+		Form10.Show()
+	End Sub
 End Class

@@ -338,7 +338,8 @@ Friend Class Form10
 
     End Sub
     Private Sub UpDown1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpDown1.Click
-        Dim iTime As Date = CDate(Text3.Text)
+        ' CDate of a bare time gives the first day of year 1, so a day is added before going back.
+        Dim iTime As Date = CDate(Text3.Text).AddDays(1)
 
         ' VB6 "hh" is 24-hour and the date part is dropped, so 00:00 minus one minute gives 23:59.
         ' CDate throws if Text3 does not hold a time.

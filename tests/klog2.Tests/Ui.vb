@@ -28,6 +28,29 @@ Module Ui
         Return Forms.Form1
     End Function
 
+    ' Runs action, answering every message box that opens meanwhile with answer; returns their
+    ' texts in order.
+    Public Function Messages(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick,
+            Sub()
+                For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                    texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                    box.DialogResult = answer
+                Next
+            End Sub
+        closer.Start()
+        action()
+        closer.Dispose()
+        Return texts
+    End Function
+
+    ' Calls a control's protected On<name> method, as its window would on a mouse click.
+    Public Sub Raise(ByVal target As Control, ByVal name As String, ByVal e As EventArgs)
+        target.GetType().GetMethod("On" & name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {e})
+    End Sub
+
     Public Function Row(ByVal item As ListViewItem) As String
         Return String.Join("|", item.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
     End Function
