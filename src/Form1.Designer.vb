@@ -9,12 +9,14 @@
 	Public WithEvents Command2 As System.Windows.Forms.Button
 	Public WithEvents Command3 As System.Windows.Forms.Button
 	Public WithEvents Command4 As System.Windows.Forms.Button
+	Public WithEvents Command5 As System.Windows.Forms.Button
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.List1 = New System.Windows.Forms.ListBox
 		Me.Command1 = New System.Windows.Forms.Button
 		Me.Command2 = New System.Windows.Forms.Button
 		Me.Command3 = New System.Windows.Forms.Button
 		Me.Command4 = New System.Windows.Forms.Button
+		Me.Command5 = New System.Windows.Forms.Button
 		Me.SuspendLayout()
 		'
 		'List1
@@ -56,6 +58,14 @@
 		Me.Command4.TabIndex = 4
 		Me.Command4.Text = "ログ入力"
 		'
+		'Command5
+		'
+		Me.Command5.Location = New System.Drawing.Point(580, 152)
+		Me.Command5.Name = "Command5"
+		Me.Command5.Size = New System.Drawing.Size(120, 28)
+		Me.Command5.TabIndex = 5
+		Me.Command5.Text = "バックアップ検索"
+		'
 		'Form1
 		'
 		Me.ClientSize = New System.Drawing.Size(712, 300)
@@ -64,6 +74,7 @@
 		Me.Controls.Add(Me.Command2)
 		Me.Controls.Add(Me.Command3)
 		Me.Controls.Add(Me.Command4)
+		Me.Controls.Add(Me.Command5)
 		Me.Name = "Form1"
 		Me.Text = "klog"
 		Me.ResumeLayout(False)

@@ -41,4 +41,8 @@ Friend Class Form1
 		Me.Visible = False
 		Form10.Show()
 	End Sub
+
+	Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command5.Click
+		Form5.Show()
+	End Sub
 End Class

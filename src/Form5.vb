@@ -644,7 +644,6 @@ Friend Class Form5
 	End Sub
 	
 	Private Sub Form5_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        AddHandler ListView1.ColumnClick, AddressOf ListView1_ColumnClick
 
         listViewItemSorter = New ListViewItemCompare
         ' Comparer modes are set for the first two columns only.

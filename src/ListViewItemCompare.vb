@@ -1,0 +1,40 @@
+Option Strict Off
+Option Explicit On
+''' <summary>
+''' Sorts a ListView's rows by the text of one column. Setting the same column again reverses
+''' the order, and a new column starts ascending.
+''' </summary>
+Public Class ListViewItemCompare
+	Implements System.Collections.IComparer
+
+	Public Enum ComparerMode
+		[String]
+	End Enum
+
+	' Starts descending on column 0, so the first sort on column 0 is ascending.
+	Private m_Column As Integer = 0
+	Private m_Order As System.Windows.Forms.SortOrder = System.Windows.Forms.SortOrder.Descending
+	' The mode of each column; String compares the column's text.
+	Public ColumnModes() As ComparerMode
+
+	Public Property Column() As Integer
+		Get
+			Return m_Column
+		End Get
+		Set(ByVal Value As Integer)
+			If m_Column = Value And m_Order = System.Windows.Forms.SortOrder.Ascending Then
+				m_Order = System.Windows.Forms.SortOrder.Descending
+			Else
+				m_Order = System.Windows.Forms.SortOrder.Ascending
+			End If
+			m_Column = Value
+		End Set
+	End Property
+
+	Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
+		Dim result As Integer
+		result = String.Compare(CType(x, System.Windows.Forms.ListViewItem).SubItems(m_Column).Text, CType(y, System.Windows.Forms.ListViewItem).SubItems(m_Column).Text)
+		If m_Order = System.Windows.Forms.SortOrder.Descending Then result = -result
+		Return result
+	End Function
+End Class
