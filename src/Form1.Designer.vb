@@ -10,6 +10,7 @@
 	Public WithEvents Command3 As System.Windows.Forms.Button
 	Public WithEvents Command4 As System.Windows.Forms.Button
 	Public WithEvents Command5 As System.Windows.Forms.Button
+	Public WithEvents Command6 As System.Windows.Forms.Button
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.List1 = New System.Windows.Forms.ListBox
 		Me.Command1 = New System.Windows.Forms.Button
@@ -17,6 +18,7 @@
 		Me.Command3 = New System.Windows.Forms.Button
 		Me.Command4 = New System.Windows.Forms.Button
 		Me.Command5 = New System.Windows.Forms.Button
+		Me.Command6 = New System.Windows.Forms.Button
 		Me.SuspendLayout()
 		'
 		'List1
@@ -66,6 +68,14 @@
 		Me.Command5.TabIndex = 5
 		Me.Command5.Text = "バックアップ検索"
 		'
+		'Command6
+		'
+		Me.Command6.Location = New System.Drawing.Point(580, 188)
+		Me.Command6.Name = "Command6"
+		Me.Command6.Size = New System.Drawing.Size(120, 28)
+		Me.Command6.TabIndex = 6
+		Me.Command6.Text = "局情報設定"
+		'
 		'Form1
 		'
 		Me.ClientSize = New System.Drawing.Size(712, 300)
@@ -75,6 +85,7 @@
 		Me.Controls.Add(Me.Command3)
 		Me.Controls.Add(Me.Command4)
 		Me.Controls.Add(Me.Command5)
+		Me.Controls.Add(Me.Command6)
 		Me.Name = "Form1"
 		Me.Text = "klog"
 		Me.ResumeLayout(False)

@@ -45,4 +45,8 @@ Friend Class Form1
 	Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command5.Click
 		Form5.Show()
 	End Sub
+
+	Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command6.Click
+		Form8.Show()
+	End Sub
 End Class

@@ -327,7 +327,7 @@ Partial Friend Class Form8
             YOU_RECIVE_FREQ_COL = 0
             YOU_RECIVE_FREQ_POINT = 0
         Else
-            MsgBox("相手局の送信電波形式の行、カラム、ポイントを入力してください")
+            MsgBox("相手局の受信周波数の行、カラム、ポイントを入力してください")
             Exit Sub
         End If
 
@@ -344,7 +344,7 @@ Partial Friend Class Form8
             YOU_RECIVE_TYPE_COL = 0
             YOU_RECIVE_TYPE_POINT = 0
         Else
-            MsgBox("相手局の受信周波数の行、カラム、ポイントを入力してください")
+            MsgBox("相手局の受信電波形式の行、カラム、ポイントを入力してください")
             Exit Sub
         End If
 
@@ -361,7 +361,7 @@ Partial Friend Class Form8
             YOU_S_RST_COL = 0
             YOU_S_RST_POINT = 0
         Else
-            MsgBox("相手局の受信電波形式の行、カラム、ポイントを入力してください")
+            MsgBox("相手局の送信ＲＳＴの行、カラム、ポイントを入力してください")
             Exit Sub
         End If
 

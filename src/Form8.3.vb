@@ -33,7 +33,7 @@ Partial Friend Class Form8
         Call Command3_Click(Command3, New System.EventArgs())
     End Sub
 
-    Private Sub Check2_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Check2_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check2.CheckStateChanged
         ' CheckState 1 is Checked. The indeterminate state (2) counts as off here, and
         ' Command3_Click also skips the grid for it.
         If Check2.CheckState = 1 Then

@@ -11,7 +11,7 @@ Partial Friend Class Form8
 	''' folder. Each station field holds three comma-separated layout values followed by its text.
 	''' Each Y_ key holds only the three layout values. The preview is redrawn last.
 	''' </summary>
-	Private Sub Form8_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Form8_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		' This instance is used only to list the fonts the printer reports.
 		Dim PR As New Printer
 		Dim i As Short

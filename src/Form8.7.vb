@@ -6,7 +6,7 @@ Partial Friend Class Form8
     ''' <summary>
     ''' Upper-cases the whole field when Enter is pressed. Every other key goes through unchanged.
     ''' </summary>
-    Private Sub Text1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Text1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text1.KeyPress
         ' KeyAscii holds the typed character's code. The handler checks it and writes it back to
         ' KeyChar.
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
@@ -32,7 +32,7 @@ Partial Friend Class Form8
     ''' Numeric key filter. It lets through digits, '-', '.', and control characters below 32. Any
     ''' other printable key beeps and is discarded.
     ''' </summary>
-    Private Sub Text11_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Text11_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text11.KeyPress
         ' KeyAscii is set to 0 to mark a rejected key. The steps below then turn that 0 into a
         ' suppressed keypress.
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
@@ -58,7 +58,7 @@ Partial Friend Class Form8
     ''' <summary>
     ''' Same filter as Text11_KeyPress: digits, '-', '.', and control characters only.
     ''' </summary>
-    Private Sub Text12_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Text12_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text12.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
         If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Then
@@ -73,7 +73,7 @@ Partial Friend Class Form8
     ''' <summary>
     ''' Same filter as Text11_KeyPress: digits, '-', '.', and control characters only.
     ''' </summary>
-    Private Sub Text13_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Text13_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text13.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
         If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Then

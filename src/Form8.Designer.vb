@@ -1,6 +1,15 @@
 Partial Class Form8
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Public ToolTip1 As System.Windows.Forms.ToolTip
+    Public WithEvents Frame4 As System.Windows.Forms.GroupBox
+
     Public WithEvents Text14 As System.Windows.Forms.TextBox
     Public WithEvents Text15 As System.Windows.Forms.TextBox
     Public WithEvents Text16 As System.Windows.Forms.TextBox

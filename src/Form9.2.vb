@@ -8,7 +8,7 @@ Partial Class Form9
     ''' fixed order: each is read, defaulted, then split from left to right. Every box is assigned
     ''' in both branches, so none keeps text from the designer or from an earlier load.
     ''' </summary>
-    Private Sub Form9_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Form9_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         ' Each TXT entry holds four comma-separated fields. Entry TXTn fills Text(3n+8) through
         ' Text(3n+10), then Textn. TXT1 fills Text11, Text12, Text13 and Text1; TXT10 fills

@@ -7,9 +7,11 @@ Partial Class Form9
 	''' Keystroke filter for one numeric field. Digits, '-', '.' and control characters reach the
 	''' box, and any other character beeps and is dropped. Every TextNN_KeyPress handler in this
 	''' class repeats this body, so a change to the allowed set must be copied into each one to keep
-	''' the fields consistent.
+	''' the fields consistent. Text107 to Text154 have no handler of their own and use this one.
 	''' </summary>
-	Private Sub Text80_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text80_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text80.KeyPress, _
+		Text107.KeyPress, Text108.KeyPress, Text109.KeyPress, Text110.KeyPress, Text111.KeyPress, Text112.KeyPress, Text113.KeyPress, Text114.KeyPress, Text115.KeyPress, Text116.KeyPress, Text117.KeyPress, Text118.KeyPress, Text119.KeyPress, Text120.KeyPress, Text121.KeyPress, Text122.KeyPress, Text123.KeyPress, Text124.KeyPress, Text125.KeyPress, Text126.KeyPress, Text127.KeyPress, Text128.KeyPress, Text129.KeyPress, Text130.KeyPress, _
+		Text131.KeyPress, Text132.KeyPress, Text133.KeyPress, Text134.KeyPress, Text135.KeyPress, Text136.KeyPress, Text137.KeyPress, Text138.KeyPress, Text139.KeyPress, Text140.KeyPress, Text141.KeyPress, Text142.KeyPress, Text143.KeyPress, Text144.KeyPress, Text145.KeyPress, Text146.KeyPress, Text147.KeyPress, Text148.KeyPress, Text149.KeyPress, Text150.KeyPress, Text151.KeyPress, Text152.KeyPress, Text153.KeyPress, Text154.KeyPress
 		' KeyAscii = 0 is used below as the "rejected" marker, set by the range test and read by
 		' the Handled check.
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
@@ -35,7 +37,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text11_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text11_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text11.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -49,7 +51,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text12_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text12_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text12.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -63,7 +65,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text13_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text13_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text13.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -77,7 +79,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text14_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text14_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text14.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -91,7 +93,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text15_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text15_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text15.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -105,7 +107,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text16_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text16_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text16.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -119,7 +121,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text17_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text17_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text17.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -133,7 +135,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text18_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text18_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text18.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -147,7 +149,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text19_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text19_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text19.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -161,7 +163,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text20_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text20_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text20.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -175,7 +177,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text21_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text21_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text21.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -189,7 +191,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text22_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text22_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text22.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -203,7 +205,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text23_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text23_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text23.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -217,7 +219,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text24_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text24_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text24.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -231,7 +233,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text25_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text25_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text25.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -245,7 +247,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text26_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text26_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text26.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -259,7 +261,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text27_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text27_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text27.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -273,7 +275,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text28_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text28_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text28.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -287,7 +289,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text29_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text29_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text29.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -301,7 +303,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text30_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text30_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text30.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -315,7 +317,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text31_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text31_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text31.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -329,7 +331,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text32_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text32_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text32.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -343,7 +345,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text33_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text33_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text33.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -357,7 +359,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text34_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text34_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text34.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -371,7 +373,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text35_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text35_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text35.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -455,7 +457,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text81_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text81_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text81.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -469,7 +471,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text82_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text82_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text82.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -483,7 +485,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text83_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text83_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text83.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -497,7 +499,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text84_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text84_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text84.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -511,7 +513,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text85_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text85_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text85.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -525,7 +527,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text86_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text86_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text86.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()
@@ -539,7 +541,7 @@ Partial Class Form9
 	''' <summary>
 	''' Same key filter as Text80_KeyPress.
 	''' </summary>
-	Private Sub Text87_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text87_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text87.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
 			Beep()

@@ -10,7 +10,7 @@ Partial Friend Class Form9
 	''' closes the form. A refused entry shows a message and returns with the form still open.
 	''' Nothing is written to the file unless every block passes.
 	''' </summary>
-	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         ' A text item counts as set when row, column and point are all filled. The item text
         ' itself may be empty in that case and is stored as "". `And` here does not short-circuit,
         ' so every box is read.

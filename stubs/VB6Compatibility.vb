@@ -22,6 +22,33 @@ Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
         End Property
     End Class
 
+    ' A control array of labels: each label is set at its index, and Label29(i) gives it back.
+    Public Class LabelArray
+        Inherits ComponentModel.Component
+        Implements ComponentModel.ISupportInitialize
+        Private ReadOnly m_Labels As New Dictionary(Of Short, Label)
+
+        Public Sub New(ByVal Container As ComponentModel.IContainer)
+            Container.Add(Me)
+        End Sub
+
+        Public Sub SetIndex(ByVal Item As Label, ByVal Index As Short)
+            m_Labels(Index) = Item
+        End Sub
+
+        Default Public ReadOnly Property Item(ByVal Index As Short) As Label
+            Get
+                Return m_Labels(Index)
+            End Get
+        End Property
+
+        Public Sub BeginInit() Implements ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ComponentModel.ISupportInitialize.EndInit
+        End Sub
+    End Class
+
     Public Module Support
 
         ' VB6 Format for the styles the program uses: date styles such as "yyyy/mm/dd" and "hh:mm"
@@ -36,6 +63,14 @@ Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
                 Return CDate(Expression).ToString(netStyle.Replace("/", "\/").Replace(":", "\:"), Globalization.CultureInfo.InvariantCulture)
             End If
             Return CStr(Expression)
+        End Function
+
+        Public Function FontChangeName(ByVal CurrentFont As Font, ByVal Name As String) As Font
+            Return New Font(Name, CurrentFont.Size, CurrentFont.Style, CurrentFont.Unit)
+        End Function
+
+        Public Function FontChangeSize(ByVal CurrentFont As Font, ByVal Size As Single) As Font
+            Return New Font(CurrentFont.FontFamily, Size, CurrentFont.Style, CurrentFont.Unit)
         End Function
 
     End Module

@@ -51,6 +51,14 @@ Module Ui
         target.GetType().GetMethod("On" & name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {e})
     End Sub
 
+    ' Sets boxes by name, each given as "Text11=2".
+    Public Sub Fill(ByVal target As Form, ByVal ParamArray boxes() As String)
+        For Each box In boxes
+            Dim parts = box.Split({"="c}, 2)
+            CType(target.GetType().GetProperty(parts(0)).GetValue(target), Control).Text = parts(1)
+        Next
+    End Sub
+
     Public Function Row(ByVal item As ListViewItem) As String
         Return String.Join("|", item.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
     End Function
