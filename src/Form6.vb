@@ -9,12 +9,17 @@ Friend Class Form6
 
 	Private Sub Form6_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Dim col As System.Windows.Forms.ColumnHeader
-		Dim itm As System.Windows.Forms.ListViewItem
+		Dim itm, row As System.Windows.Forms.ListViewItem
+		Dim j As Short
 		For Each col In Form2.ListView1.Columns
 			ListView1.Columns.Add(col.Text, col.Width)
 		Next col
+		' Each row is built from the log list's texts, column by column.
 		For Each itm In Form2.ListView1.Items
-			ListView1.Items.Add(CType(itm.Clone(), System.Windows.Forms.ListViewItem))
+			row = ListView1.Items.Add(itm.Text)
+			For j = 1 To itm.SubItems.Count - 1
+				row.SubItems.Add(itm.SubItems(j).Text)
+			Next j
 		Next itm
 	End Sub
 

@@ -15,4 +15,26 @@ Public Class PrintTests
         Assert.Equal("JR3AAA", klog2.Module1.YOU_CALL)
         Assert.Equal("43", klog2.Module1.GetINIValue("NO", "INFOMATION", AppDir & "\klog.ini"))
     End Sub
+
+    <Fact>
+    Public Sub ClosingTheLogListAndTheCountKeepsTheLogForPrinting()
+        Dim main = Start("2024/01/05,10:00,10:05,JA1ABC,145.80,10,FM,435.80,FM,PM95,Tokyo,,FO-29,59,57" & vbLf &
+                         "2024/01/06,11:00,11:10,JH2XYZ,7.05,50,CW,7.05,CW,PM84,Nagoya,,,599,579" & vbLf)
+        main.Command1.PerformClick()
+        main.Command2.PerformClick()
+        Application.DoEvents()
+        Forms.Form2.Close()
+        Forms.Form4.Close()
+        Application.DoEvents()
+        main.Command1.PerformClick()
+        main.Command2.PerformClick()
+        Assert.Equal(2, Forms.Form2.ListView1.Items.Count)
+        Assert.Equal("2", Forms.Form2.Label18.Text)
+        Assert.Equal("2", Forms.Form4.Label6.Text)
+        main.Command3.PerformClick()
+        Forms.Form6.ListView1.Items(1).Selected = True
+        Forms.Form6.Command1.PerformClick()
+        Assert.Equal({"QSL_0001.png"}, Directory.GetFiles(AppDir, "QSL_*.png").Select(Function(f) Path.GetFileName(f)))
+        Assert.Equal("JH2XYZ", klog2.Module1.YOU_CALL)
+    End Sub
 End Class
