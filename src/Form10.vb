@@ -227,6 +227,10 @@ Friend Class Form10
         ' Text2 is hidden. The start time is stored there and shown through Combo9 and Combo10.
         Text2.Text = VB6.Format(TimeOfDay, "hh:mm")
         Text3.Text = Text2.Text
+        ' Their handlers write Combo9 & ":" & Combo10 back to Text2 and Text3.
+        Dim st_time As String = Text2.Text
+        Combo9.Text = Mid(st_time, 1, 2)
+        Combo10.Text = Mid(st_time, 4, 2)
 
         ret = GetINIValue("SAT", "TABLE", My.Application.Info.DirectoryPath & "\" & "klog.ini")
         If ret <> "ERROR" Then		'セクションがあるか

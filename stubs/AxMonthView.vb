@@ -21,6 +21,8 @@ Namespace Global.AxMSComCtl2
 
         Public Sub New()
             MaxSelectionCount = 1
+            ' Mono's MonthCalendar draws no days at the default 8.25 pt; at 8 pt it does.
+            Font = New Font(Font.FontFamily, 8.0!)
         End Sub
 
         ' The ActiveX control's saved state; this stand-in keeps none.

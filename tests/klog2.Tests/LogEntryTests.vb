@@ -19,6 +19,16 @@ Public Class LogEntryTests
     End Sub
 
     <Fact>
+    Public Sub TheStartTimeShownIsTheOneSaved()
+        Dim entry = OpenEntry()
+        Assert.Equal(entry.Text2.Text, entry.Combo9.Text & ":" & entry.Combo10.Text)
+        entry.Text4.Text = "JA2BBB"
+        entry.Combo6.Text = "430"
+        entry.Command2.PerformClick()
+        Assert.Equal(entry.Combo9.Text & ":" & entry.Combo10.Text, File.ReadAllLines(Path.Combine(AppDir, "klog.csv"))(1).Split(","c)(1))
+    End Sub
+
+    <Fact>
     Public Sub SavingWithoutCallSignOrFrequencyShowsItsMessageAndSavesNothing()
         Dim entry = OpenEntry()
         Assert.Equal({"コールサインを入力してください"}, Messages(Sub() entry.Command2.PerformClick()))
