@@ -87,15 +87,21 @@ Friend Class Form5
             sv_sat = buff(13)
 			
 			' Lines with 14 or more fields supply the RST pair, and 16 or more the QSL pair.
-			' Shorter lines leave these variables as the previous line set them.
+			' Shorter lines get them empty.
 			If i >= 14 Then
                 sv_s_rst = buff(14)
                 sv_r_rst = buff(15)
+            Else
+                sv_s_rst = ""
+                sv_r_rst = ""
             End If
 			
 			If i >= 16 Then
                 sv_qsl_s = buff(16)
                 sv_qsl_r = buff(17)
+            Else
+                sv_qsl_s = ""
+                sv_qsl_r = ""
 			End If
 			
 			Call hit_data_select(i)
@@ -435,11 +441,17 @@ Friend Class Form5
 			If i >= 14 Then
                 sv_s_rst = buff(14)
                 sv_r_rst = buff(15)
+            Else
+                sv_s_rst = ""
+                sv_r_rst = ""
             End If
 			
 			If i >= 16 Then
                 sv_qsl_s = buff(16)
                 sv_qsl_r = buff(17)
+            Else
+                sv_qsl_s = ""
+                sv_qsl_r = ""
 			End If
 			
 			

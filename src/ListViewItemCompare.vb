@@ -33,8 +33,15 @@ Public Class ListViewItemCompare
 
 	Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
 		Dim result As Integer
-		result = String.Compare(CType(x, System.Windows.Forms.ListViewItem).SubItems(m_Column).Text, CType(y, System.Windows.Forms.ListViewItem).SubItems(m_Column).Text)
+		result = String.Compare(ColumnText(x), ColumnText(y))
 		If m_Order = System.Windows.Forms.SortOrder.Descending Then result = -result
 		Return result
+	End Function
+
+	' Mono sorts on every Items.Add, and Form5 adds a row before its other columns: a column
+	' that a row does not hold yet reads as empty text.
+	Private Function ColumnText(ByVal item As System.Windows.Forms.ListViewItem) As String
+		If m_Column < item.SubItems.Count Then Return item.SubItems(m_Column).Text
+		Return ""
 	End Function
 End Class
