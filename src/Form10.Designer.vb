@@ -401,7 +401,7 @@
         Me.Combo6.BackColor = System.Drawing.SystemColors.Window
         Me.Combo6.Cursor = System.Windows.Forms.Cursors.Default
         Me.Combo6.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Combo6.Items.AddRange(New Object() {"1.9", "3.5", "7", "10", "14", "18", "21", "24", "28", "50", "144", "430", "1200", "2400", "hhhg"})
+        Me.Combo6.Items.AddRange(New Object() {"1.9", "3.5", "7", "10", "14", "18", "21", "24", "28", "50", "144", "430", "1200", "2400"})
         Me.Combo6.Location = New System.Drawing.Point(480, 12)
         Me.Combo6.Name = "Combo6"
         Me.Combo6.RightToLeft = System.Windows.Forms.RightToLeft.No

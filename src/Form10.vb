@@ -97,6 +97,11 @@ Friend Class Form10
 
     Private Sub data_save()
         Dim log_st As String
+        ' A comma typed in a box would split the saved line into extra fields, so it is saved, and
+        ' listed, as the full-width "，".
+        For Each box As Control In New Control() {Text1, Text2, Text3, Text4, Combo6, Combo3, Combo1, Combo7, Combo2, Text7, Text8, Text9, Combo8, Combo4, Combo5}
+            If InStr(box.Text, ",") > 0 Then box.Text = Replace(box.Text, ",", "，")
+        Next
         ' The field order here differs from the list view column order. For example, send
         ' frequency is the fifth field here but column 10 there.
         log_st = Text1.Text & "," & Text2.Text & "," & Text3.Text & "," & Text4.Text & "," & Combo6.Text

@@ -57,14 +57,17 @@ Friend Class Form5
 		Do While Not EOF(1)
 			
 			iData = LineInput(1)
+			ReDim buff(17)
 			i = 1
-			' Fields are split on every comma, with no special handling of quotes. buff is 1-based
-			' with room for 17 fields, and i ends as the field count of the line.
+			' Fields are split on every comma, with no special handling of quotes. buff is 1-based,
+			' empty for each line and grown for a line of more than 17 fields, and i ends as the
+			' field count of the line.
 			Do While InStr(iData, ",") > 0
 				
 				buff(i) = Mid(iData, 1, InStr(iData, ",") - 1)
 				iData = Mid(iData, InStr(iData, ",") + 1)
 				i = i + 1
+				If i > UBound(buff) Then ReDim Preserve buff(i)
 				
 			Loop 
 			
@@ -410,15 +413,19 @@ Friend Class Form5
 		
 		FileOpen(1, My.Application.Info.DirectoryPath & "\" & Label11.Text, OpenMode.Input, , , 32000)
 		
+		' Finally closes the file even when a line fails, so a later load or search can open it.
+		Try
 		Do While Not EOF(1)
 			
 			iData = LineInput(1)
+			ReDim buff(17)
 			i = 1
 			Do While InStr(iData, ",") > 0
 				
 				buff(i) = Mid(iData, 1, InStr(iData, ",") - 1)
 				iData = Mid(iData, InStr(iData, ",") + 1)
 				i = i + 1
+				If i > UBound(buff) Then ReDim Preserve buff(i)
 				
 			Loop 
 			
@@ -559,11 +566,12 @@ Friend Class Form5
 			rec_cnt = rec_cnt + 1
 			
 		Loop 
-		
+		Finally
 		ReDim valueArray(0)
 		valueArray(0) = 1
 		
 		FileClose(valueArray)
+		End Try
 		
 		Label5.Text = CStr(ListView1.Items.Count)
 		Label6.Text = CStr(ListView1.Items.Count)

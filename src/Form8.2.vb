@@ -170,6 +170,9 @@ Partial Friend Class Form8
         End If
 
         ''相手局
+        ' A position that is not a number, or a point outside -32768 to 32767, goes to
+        ' position_error below, which refuses the save.
+        On Error GoTo position_error
 
         If (Text41.Text <> "") And _
             (Text42.Text <> "") And _
@@ -181,7 +184,7 @@ Partial Friend Class Form8
             ' CSng and CShort throw on text that is not a number, and CShort also throws outside
             ' -32768 to 32767. This happens before any file write, so nothing is saved, but the
             ' TMP_ and YOU_ values set so far stay changed. Every contacted-station block below
-            ' behaves the same way.
+            ' behaves the same way, and position_error shows the refusal.
             YOU_CALL_GYOU = CSng(Text41.Text)
             YOU_CALL_COL = CSng(Text42.Text)
             YOU_CALL_POINT = CShort(Text43.Text)
@@ -437,7 +440,7 @@ Partial Friend Class Form8
         ' From here to On Error GoTo 0, a run-time error in any assignment is skipped and
         ' execution goes on to the next line. The variable that failed keeps its earlier value and
         ' the save below still runs. The call, ZIP and first-address positions above lie outside
-        ' this range.
+        ' this range and go to position_error.
         On Error Resume Next
 
         INF_ADR2 = Text4.Text
@@ -539,6 +542,9 @@ Partial Friend Class Form8
         ' Close runs only after every value is written; any earlier Exit Sub leaves the form open
         ' with the entries intact.
         Close()
+        Exit Sub
+position_error:
+        MsgBox("行、カラム、ポイントを数値で入力してください")
     End Sub
 
 End Class

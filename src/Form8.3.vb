@@ -145,6 +145,7 @@ Partial Friend Class Form8
 
             gr.DrawLine(cPen, xx, yy, xx2, yy2)
         Next i
+        cPen.Dispose()
 
     End Sub
 
@@ -166,11 +167,11 @@ Partial Friend Class Form8
 
 
         ' An empty line is skipped entirely, and its row, column and size boxes are not read.
-        If Text1.Text <> "" Then
+        If Text1.Text <> "" And Val(Text13.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             ' Val yields 0 for empty or non-numeric text, and Font rejects a size of 0 or less. So
-            ' the size box must hold a positive number whenever the line has text.
+            ' a line is drawn only when its size box holds a positive number.
             fontsize = CSng(Val(Text13.Text))
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
             ' Converts a cell to pixels: column 10, row 3 gives x = 80, y = 48, matching the grid
@@ -184,7 +185,7 @@ Partial Friend Class Form8
         End If
 
 
-        If Text2.Text <> "" Then
+        If Text2.Text <> "" And Val(Text16.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text16.Text))
@@ -196,7 +197,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If Text3.Text <> "" Then
+        If Text3.Text <> "" And Val(Text19.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text19.Text))
@@ -208,7 +209,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If Text4.Text <> "" Then
+        If Text4.Text <> "" And Val(Text22.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text22.Text))
@@ -220,7 +221,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If Text5.Text <> "" Then
+        If Text5.Text <> "" And Val(Text25.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text25.Text))
@@ -233,7 +234,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If Text6.Text <> "" Then
+        If Text6.Text <> "" And Val(Text28.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text28.Text))
@@ -245,7 +246,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If Text7.Text <> "" Then
+        If Text7.Text <> "" And Val(Text31.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text31.Text))
@@ -257,7 +258,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If Text8.Text <> "" Then
+        If Text8.Text <> "" And Val(Text34.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text34.Text))
@@ -270,7 +271,7 @@ Partial Friend Class Form8
         End If
 
 
-        If Text9.Text <> "" Then
+        If Text9.Text <> "" And Val(Text37.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text37.Text))
@@ -282,7 +283,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If Text10.Text <> "" Then
+        If Text10.Text <> "" And Val(Text40.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text40.Text))
@@ -311,9 +312,9 @@ Partial Friend Class Form8
         Dim Brush0 As New SolidBrush(Color.Red)
 
 
-        ' A field is shown only when its size box holds a number; the sample text itself is fixed.
-        ' IsNumeric also accepts 0 and negative values, which Font rejects.
-        If IsNumeric(Text43.Text) Then
+        ' A field is shown only when its size box holds a positive number, since Font rejects 0
+        ' and negative sizes; the sample text itself is fixed.
+        If IsNumeric(Text43.Text) And Val(Text43.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text43.Text))
@@ -325,7 +326,8 @@ Partial Friend Class Form8
 
             ' The six large bold characters sit at fixed pixels, not at the cell from
             ' Text41/Text42. They go on row 2 (y = 32) at x = 144 to 304 in steps of 32, i.e.
-            ' every fourth column from 18 to 38. They appear only when Text43 is numeric.
+            ' every fourth column from 18 to 38. They appear only when Text43 holds a positive
+            ' number.
             fontsize = 20
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Bold)
             x0 = 144
@@ -378,7 +380,7 @@ Partial Friend Class Form8
 
         ' The date, time and other fields below follow the same rule: row box, then column box,
         ' then the size box that gates drawing.
-        If IsNumeric(Text46.Text) Then
+        If IsNumeric(Text46.Text) And Val(Text46.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text46.Text))
@@ -389,7 +391,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If IsNumeric(Text49.Text) Then
+        If IsNumeric(Text49.Text) And Val(Text49.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text49.Text))
@@ -400,7 +402,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If IsNumeric(Text52.Text) Then
+        If IsNumeric(Text52.Text) And Val(Text52.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text52.Text))
@@ -411,7 +413,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If IsNumeric(Text55.Text) Then
+        If IsNumeric(Text55.Text) And Val(Text55.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text55.Text))
@@ -422,7 +424,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If IsNumeric(Text58.Text) Then
+        If IsNumeric(Text58.Text) And Val(Text58.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text58.Text))
@@ -434,7 +436,7 @@ Partial Friend Class Form8
         End If
 
 
-        If IsNumeric(Text61.Text) Then
+        If IsNumeric(Text61.Text) And Val(Text61.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text61.Text))
@@ -445,7 +447,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If IsNumeric(Text64.Text) Then
+        If IsNumeric(Text64.Text) And Val(Text64.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text64.Text))
@@ -456,7 +458,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If IsNumeric(Text67.Text) Then
+        If IsNumeric(Text67.Text) And Val(Text67.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text67.Text))
@@ -468,7 +470,7 @@ Partial Friend Class Form8
         End If
 
 
-        If IsNumeric(Text70.Text) Then
+        If IsNumeric(Text70.Text) And Val(Text70.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text70.Text))
@@ -479,7 +481,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If IsNumeric(Text73.Text) Then
+        If IsNumeric(Text73.Text) And Val(Text73.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text73.Text))
@@ -490,7 +492,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If IsNumeric(Text76.Text) Then
+        If IsNumeric(Text76.Text) And Val(Text76.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text76.Text))
@@ -501,7 +503,7 @@ Partial Friend Class Form8
             myFont.Dispose()
         End If
 
-        If IsNumeric(Text79.Text) Then
+        If IsNumeric(Text79.Text) And Val(Text79.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text79.Text))
@@ -513,7 +515,7 @@ Partial Friend Class Form8
         End If
 
         ' This field reads Text81 to Text83. Text80 is not part of any triplet.
-        If IsNumeric(Text83.Text) Then
+        If IsNumeric(Text83.Text) And Val(Text83.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
             fontsize = CSng(Val(Text83.Text))

@@ -15,10 +15,10 @@ Partial Friend Class Form8
 
         Call Picture1_Cls()
 
-        If Text1.Text <> "" Then
-            ' Text13 must hold a positive number, because Val returns 0 for empty or non-numeric
-            ' text and a Font of size 0 throws ArgumentException. The same holds for Text16,
-            ' Text19 and Text22 below.
+        If Text1.Text <> "" And Val(Text13.Text) > 0 Then
+            ' The field is drawn only when Text13 holds a positive number, because Val returns 0
+            ' for empty or non-numeric text and a Font of size 0 throws ArgumentException. The same
+            ' holds for Text16, Text19 and Text22 below.
             Dim font_size As Single = CSng(Val(Text13.Text))
             roma = New Font("ＭＳ 明朝", font_size)
             pic_x = 40
@@ -29,7 +29,7 @@ Partial Friend Class Form8
             roma.Dispose()
         End If
 
-        If Text2.Text <> "" Then
+        If Text2.Text <> "" And Val(Text16.Text) > 0 Then
             Dim font_size As Single = CSng(Val(Text16.Text))
             roma = New Font("ＭＳ 明朝", font_size)
             pic_x = 40
@@ -38,7 +38,7 @@ Partial Friend Class Form8
             roma.Dispose()
         End If
 
-        If Text3.Text <> "" Then
+        If Text3.Text <> "" And Val(Text19.Text) > 0 Then
             ' This resizes the picture box's own font, which stays changed after this method
             ' returns. The text itself is drawn with roma, not with Picture1.Font.
             Me.Picture1.Font = Microsoft.VisualBasic.Compatibility.VB6.Support.FontChangeSize(Me.Picture1.Font, CSng(Val(Text19.Text)))
@@ -52,7 +52,7 @@ Partial Friend Class Form8
             roma.Dispose()
         End If
 
-        If Text4.Text <> "" Then
+        If Text4.Text <> "" And Val(Text22.Text) > 0 Then
             Dim font_size As Single = CSng(Val(Text22.Text))
             roma = New Font("ＭＳ 明朝", font_size)
             pic_x = 120
@@ -228,8 +228,8 @@ Partial Friend Class Form8
 
 
     ''' <summary>
-    ''' Draws the magenta captions and the ruling lines. The pen coordinates use much larger
-    ''' multipliers than the text does, for example 60 * 29 = 1740 and 4.5 * 16 * 15 = 1080.
+    ''' Draws the magenta captions and the ruling lines. The rules from y = 1296 on are given in
+    ''' twips, as on the printed card, and drawn at a fifteenth of them, in the preview's pixels.
     ''' </summary>
     Private Sub SAMPLE_KEISEN_DISP()
 
@@ -337,44 +337,44 @@ Partial Friend Class Form8
         pic_y = 60 * 16
         magG.DrawLine(myPen, wpic_x, wpic_y, pic_x, pic_y)
 
-        ' The horizontal rules sit at y = 1296, 1680, 1920, 2400 and 2880, and each runs from x =
-        ' 0 to 4906.8.
+        ' The horizontal rules sit at y = 1296, 1680, 1920, 2400 and 2880 twips, and each runs from
+        ' x = 0 to 4906.8 twips: in pixels y = 86.4 to 192, x = 0 to 327.1.
         wpic_x = 0 * 15 * 16
         wpic_y = 1296
         pic_x = 4906.8
         pic_y = 1296
-        magG.DrawLine(myPen, wpic_x, wpic_y, pic_x, pic_y)
+        magG.DrawLine(myPen, wpic_x / 15, wpic_y / 15, pic_x / 15, pic_y / 15)
 
         wpic_x = 0 * 15 * 16
         wpic_y = 1680
         pic_x = 4906.8
         pic_y = 1680
-        magG.DrawLine(myPen, wpic_x, wpic_y, pic_x, pic_y)
+        magG.DrawLine(myPen, wpic_x / 15, wpic_y / 15, pic_x / 15, pic_y / 15)
 
         wpic_x = 0 * 15 * 16
         wpic_y = 1920
         pic_x = 4906.8
         pic_y = 1920
-        magG.DrawLine(myPen, wpic_x, wpic_y, pic_x, pic_y)
+        magG.DrawLine(myPen, wpic_x / 15, wpic_y / 15, pic_x / 15, pic_y / 15)
 
         wpic_x = 0 * 15 * 16
         wpic_y = 2400
         pic_x = 4906.8
         pic_y = 2400
-        magG.DrawLine(myPen, wpic_x, wpic_y, pic_x, pic_y)
+        magG.DrawLine(myPen, wpic_x / 15, wpic_y / 15, pic_x / 15, pic_y / 15)
 
         wpic_x = 0 * 15 * 16
         wpic_y = 2880
         pic_x = 4906.8
         pic_y = 2880
-        magG.DrawLine(myPen, wpic_x, wpic_y, pic_x, pic_y)
+        magG.DrawLine(myPen, wpic_x / 15, wpic_y / 15, pic_x / 15, pic_y / 15)
 
         wpic_x = 0 * 15 * 16
         ' (04.5) * 16 * 15 = 1080, which is the top of every vertical rule below.
         wpic_y = (04.5) * 16 * 15
         pic_x = 0
         pic_y = 2880
-        magG.DrawLine(myPen, wpic_x, wpic_y, pic_x, pic_y)
+        magG.DrawLine(myPen, wpic_x / 15, wpic_y / 15, pic_x / 15, pic_y / 15)
 
         ' The verticals at x = 1740, 2784, 3364 and 4176 stop at y = 1680, the second horizontal
         ' rule. The verticals at x = 0, 464 and 4906.8 run down to 2880.
@@ -382,37 +382,38 @@ Partial Friend Class Form8
         wpic_y = (04.5) * 16 * 15
         pic_x = 1740
         pic_y = 1680
-        magG.DrawLine(myPen, wpic_x, wpic_y, pic_x, pic_y)
+        magG.DrawLine(myPen, wpic_x / 15, wpic_y / 15, pic_x / 15, pic_y / 15)
 
         wpic_x = 2784
         wpic_y = (04.5) * 16 * 15
         pic_x = 2784
         pic_y = 1680
-        magG.DrawLine(myPen, wpic_x, wpic_y, pic_x, pic_y)
+        magG.DrawLine(myPen, wpic_x / 15, wpic_y / 15, pic_x / 15, pic_y / 15)
 
         wpic_x = 3364
         wpic_y = (04.5) * 16 * 15
         pic_x = 3364
         pic_y = 1680
-        magG.DrawLine(myPen, wpic_x, wpic_y, pic_x, pic_y)
+        magG.DrawLine(myPen, wpic_x / 15, wpic_y / 15, pic_x / 15, pic_y / 15)
 
         wpic_x = 4176
         wpic_y = (04.5) * 16 * 15
         pic_x = 4176
         pic_y = 1680
-        magG.DrawLine(myPen, wpic_x, wpic_y, pic_x, pic_y)
+        magG.DrawLine(myPen, wpic_x / 15, wpic_y / 15, pic_x / 15, pic_y / 15)
 
         wpic_x = 16 * 29
         wpic_y = (04.5) * 16 * 15
         pic_x = 16 * 29
         pic_y = 2880
-        magG.DrawLine(myPen, wpic_x, wpic_y, pic_x, pic_y)
+        magG.DrawLine(myPen, wpic_x / 15, wpic_y / 15, pic_x / 15, pic_y / 15)
 
         wpic_x = 4906.8
         wpic_y = (04.5) * 16 * 15
         pic_x = 4906.8
         pic_y = 2880
-        magG.DrawLine(myPen, wpic_x, wpic_y, pic_x, pic_y)
+        magG.DrawLine(myPen, wpic_x / 15, wpic_y / 15, pic_x / 15, pic_y / 15)
+        myPen.Dispose()
 
     End Sub
 

@@ -523,7 +523,7 @@ Partial Friend Class Form8
 		Else
 			Text76.Text = VB.Left(TMP_Y_POWER, VB.InStr(TMP_Y_POWER, ",") - 1)
 		End If
-		TMP_Y_S_RST = VB.Mid(TMP_Y_S_RST, VB.InStr(TMP_Y_S_RST, ",") + 1)
+		TMP_Y_POWER = VB.Mid(TMP_Y_POWER, VB.InStr(TMP_Y_POWER, ",") + 1)
 		TMP_Y_BIKOU = GetINIValue("Y_BIKOU", "INFOMATION", My.Application.Info.DirectoryPath & "\klog.ini")
 		If TMP_Y_BIKOU = "ERROR" Then
 			TMP_Y_BIKOU = ",,,"

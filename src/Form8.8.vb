@@ -15,9 +15,10 @@ Partial Friend Class Form8
         ' there are, is not checked here.
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        ' Together the three tests leave exactly 0-31, 45, 46 and 48-57. Plus 43 and comma 44 fall
+        ' Together the tests leave exactly 0-31, 45, 46 and 48-57. Plus 43 and comma 44 fall
         ' inside 32-44. Slash 47 sits between the period and the digits, so it needs its own test.
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        ' Asc gives a double-byte character, such as a full-width digit, a negative code.
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If
@@ -33,7 +34,7 @@ Partial Friend Class Form8
     Private Sub Text68_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text68.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If
@@ -46,7 +47,7 @@ Partial Friend Class Form8
     Private Sub Text69_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text69.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If
@@ -59,7 +60,7 @@ Partial Friend Class Form8
     Private Sub Text70_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text70.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If
@@ -72,7 +73,7 @@ Partial Friend Class Form8
     Private Sub Text71_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text71.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If
@@ -85,7 +86,7 @@ Partial Friend Class Form8
     Private Sub Text72_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text72.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If
@@ -98,7 +99,7 @@ Partial Friend Class Form8
     Private Sub Text73_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text73.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If
@@ -111,7 +112,7 @@ Partial Friend Class Form8
     Private Sub Text74_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text74.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If
@@ -124,7 +125,7 @@ Partial Friend Class Form8
     Private Sub Text75_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text75.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If
@@ -137,7 +138,7 @@ Partial Friend Class Form8
     Private Sub Text76_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text76.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If
@@ -150,7 +151,7 @@ Partial Friend Class Form8
     Private Sub Text77_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text77.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If
@@ -163,7 +164,7 @@ Partial Friend Class Form8
     Private Sub Text78_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text78.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If
@@ -176,7 +177,7 @@ Partial Friend Class Form8
     Private Sub Text79_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text79.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If
@@ -210,7 +211,7 @@ Partial Friend Class Form8
     Private Sub Text81_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text81.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If
@@ -223,7 +224,7 @@ Partial Friend Class Form8
     Private Sub Text82_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text82.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If
@@ -236,7 +237,7 @@ Partial Friend Class Form8
     Private Sub Text83_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text83.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Call Beep()
             KeyAscii = 0
         End If

@@ -15,14 +15,15 @@ Partial Class Form9
 		' KeyAscii = 0 is used below as the "rejected" marker, set by the range test and read by
 		' the Handled check.
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		' The three tests reject 32-44 (space through ','), 47 ('/') and every code above 57
-		' ('9'), which includes all letters. Only 45 '-', 46 '.', the digits 48-57 and codes under
+		' The tests reject 32-44 (space through ','), 47 ('/'), every code above 57 ('9'), which
+		' includes all letters, and the negative codes Asc gives for a double-byte character such
+		' as a full-width digit or kana. Only 45 '-', 46 '.', the digits 48-57 and codes under
 		' 32 are kept. For example, '+' is 43 and beeps, '.' is 46 and passes, and 'A' is 65 and
 		' beeps. Codes under 32 pass so that Backspace (8) still deletes and Ctrl+V (22) still
 		' reaches the box. Pasted text never raises KeyPress for its characters, so it is not
 		' checked here. Each key is judged alone, so the position and count of '-' and '.' are not
 		' checked: "1-2..3" can be typed.
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -39,7 +40,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text11_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text11.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -53,7 +54,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text12_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text12.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -67,7 +68,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text13_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text13.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -81,7 +82,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text14_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text14.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -95,7 +96,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text15_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text15.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -109,7 +110,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text16_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text16.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -123,7 +124,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text17_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text17.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -137,7 +138,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text18_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text18.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -151,7 +152,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text19_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text19.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -165,7 +166,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text20_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text20.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -179,7 +180,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text21_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text21.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -193,7 +194,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text22_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text22.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -207,7 +208,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text23_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text23.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -221,7 +222,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text24_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text24.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -235,7 +236,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text25_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text25.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -249,7 +250,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text26_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text26.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -263,7 +264,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text27_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text27.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -277,7 +278,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text28_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text28.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -291,7 +292,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text29_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text29.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -305,7 +306,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text30_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text30.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -319,7 +320,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text31_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text31.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -333,7 +334,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text32_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text32.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -347,7 +348,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text33_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text33.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -361,7 +362,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text34_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text34.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -375,7 +376,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text35_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text35.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -389,7 +390,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text36_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text36.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -403,7 +404,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text37_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text37.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -417,7 +418,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text38_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text38.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -431,7 +432,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text39_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text39.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -445,7 +446,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text40_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text40.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -459,7 +460,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text81_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text81.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -473,7 +474,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text82_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text82.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -487,7 +488,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text83_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text83.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -501,7 +502,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text84_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text84.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -515,7 +516,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text85_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text85.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -529,7 +530,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text86_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text86.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -543,7 +544,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text87_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text87.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -557,7 +558,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text88_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text88.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -571,7 +572,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text89_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text89.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -585,7 +586,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text90_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text90.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -599,7 +600,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text91_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text91.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -613,7 +614,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text92_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text92.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -627,7 +628,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text93_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text93.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -641,7 +642,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text94_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text94.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -655,7 +656,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text95_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text95.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -669,7 +670,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text96_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text96.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -683,7 +684,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text97_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text97.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -697,7 +698,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text98_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text98.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -711,7 +712,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text99_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text99.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -725,7 +726,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text100_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text100.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -739,7 +740,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text101_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text101.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -753,7 +754,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text102_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text102.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -767,7 +768,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text103_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text103.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -781,7 +782,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text104_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text104.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -795,7 +796,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text105_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text105.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If
@@ -809,7 +810,7 @@ Partial Class Form9
 	''' </summary>
 	Private Sub Text106_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text106.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Then
+		If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
 			Beep()
 			KeyAscii = 0
 		End If

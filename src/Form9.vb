@@ -11,6 +11,9 @@ Partial Friend Class Form9
 	''' Nothing is written to the file unless every block passes.
 	''' </summary>
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+        ' A value that is not a number, or a point or thickness outside -32768 to 32767, goes to
+        ' position_error below, which refuses the save.
+        On Error GoTo position_error
         ' A text item counts as set when row, column and point are all filled. The item text
         ' itself may be empty in that case and is stored as "". `And` here does not short-circuit,
         ' so every box is read.
@@ -20,7 +23,8 @@ Partial Friend Class Form9
             TMP_TXT1 = Text11.Text & "," & Text12.Text & "," & Text13.Text & "," & Text1.Text
             ' This assignment runs after the string above is built. If a conversion throws,
             ' TMP_TXT1 already holds the raw entry while the numeric fields keep their previous
-            ' values. CSng parses with the current culture and throws on non-numeric input.
+            ' values. CSng parses with the current culture and throws on non-numeric input, which
+            ' ends at position_error.
             TMP_TXT1_GYOU = CSng(Text11.Text)
             TMP_TXT1_COL = CSng(Text12.Text)
             ' Point is a Short, so values outside -32768..32767 throw. Fractions are rounded to
@@ -555,6 +559,7 @@ Partial Friend Class Form9
         ' the application's own directory, section "INFOMATION", keys TXT1 to TXT10. The
         ' parentheses around each variable pass a copy, so SetINIValue cannot change the globals
         ' even if its parameter is ByRef. Unset items are still written, as ",,,".
+        On Error GoTo 0
         SetINIValue((TMP_TXT1), ("TXT1"), "INFOMATION", My.Application.Info.DirectoryPath & "\klog.ini")
         SetINIValue((TMP_TXT2), ("TXT2"), "INFOMATION", My.Application.Info.DirectoryPath & "\klog.ini")
         SetINIValue((TMP_TXT3), ("TXT3"), "INFOMATION", My.Application.Info.DirectoryPath & "\klog.ini")
@@ -587,5 +592,8 @@ Partial Friend Class Form9
         ' The form closes only on this path. Every refusal above returns before this line and
         ' keeps the dialog open with its entries intact.
         Me.Close()
+        Exit Sub
+position_error:
+        MsgBox("行、カラム、ポイント、始点、終点、線の太さを数値で入力してください")
     End Sub
 End Class

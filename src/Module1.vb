@@ -539,8 +539,8 @@ end1:
         ' shifts all later fields.
         Dim inx, inx2, cnt, col_idx As Short
         Dim buf As String
-        ' Slots 1 to 17 hold the fields and slot 0 is unused, so a line may hold at most 17
-        ' fields. Slots are not cleared between lines.
+        ' Slots 1 to 17 hold the fields and slot 0 is unused. Each line starts with empty slots,
+        ' and the array grows for a line of more than 17 fields, whose extra fields are not shown.
         Dim vardata(17) As String
         Dim wList As ListViewItem
 
@@ -558,12 +558,14 @@ end1:
 
         Do Until EOF(1)
             buf = LineInput(1)
+            ReDim vardata(17)
             inx = 1
             ' After this loop, inx is the number of fields: 12 commas give inx 13.
             Do While InStr(buf, ",") > 0
                 vardata(inx) = Microsoft.VisualBasic.Mid(buf, 1, (InStr(buf, ",") - 1))
                 buf = Microsoft.VisualBasic.Mid(buf, (InStr(buf, ",") + 1))
                 inx = inx + 1
+                If inx > UBound(vardata) Then ReDim Preserve vardata(inx)
             Loop
             vardata(inx) = buf
             ' The first field is reformatted as yyyy/mm/dd.
@@ -663,7 +665,7 @@ end1:
         YOU_SAT = Form6.ListView1.Items(i).SubItems(4).Text
         YOU_BIKOU = Form6.ListView1.Items(i).SubItems(9).Text
         YOU_POWER = Form6.ListView1.Items(i).SubItems(14).Text
-        YOU_S_RST = Form6.ListView1.Items(i).SubItems(8).Text
+        YOU_S_RST = Form6.ListView1.Items(i).SubItems(7).Text
 
         sv_r_rst = Form6.ListView1.Items(i).SubItems(8).Text
 
@@ -1021,7 +1023,8 @@ end1:
         Dim start_time2 As Single        'WAIT用開始時刻退避
         wait_sw = 1
         start_time2 = VB.Timer()
-        Do While (VB.Timer() <= start_time2 + sc)
+        ' Timer goes back to 0 at midnight, which also ends the wait.
+        Do While (VB.Timer() <= start_time2 + sc) And (VB.Timer() >= start_time2)
             Application.DoEvents()
         Loop
 

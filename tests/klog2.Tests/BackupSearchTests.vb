@@ -112,18 +112,19 @@ Public Class BackupSearchTests
     End Sub
 
     <Fact>
-    Public Sub AShortLineAfterALongerOneHasEmptyRstAndQsl()
+    Public Sub AShortLineAfterALongerOneHasEmptyRstAndQslAndAnOverlongLineLoads()
         Dim backupForm = OpenBackup()
         File.WriteAllText(Path.Combine(AppDir, "klog_20240301.csv"), "2023/12/20,10:00,10:05,JA1ABC,145.80,10,FM,435.80,FM,PM95,Tokyo,,FO-29,59,57,Y,N" & vbLf &
-                          "2023/12/21,10:30,10:40,JS1NEW,145.90,5,FM,435.90,FM,PM95,Kawasaki,,SO-50" & vbLf)
+                          "2023/12/21,10:30,10:40,JS1NEW,145.90,5,FM,435.90,FM,PM95,Kawasaki,,SO-50" & vbLf &
+                          "2023/12/22,11:00,11:05,JR1LNG,145.80,10,FM,435.80,FM,PM95,Tokyo,rig, ant, wx,FO-29,59,57,N,Y" & vbLf)
         backupForm.File1.Refresh()
         backupForm.File1.SelectedItem = "klog_20240301.csv"
         backupForm.Timer1.Enabled = False
-        Dim rstAndQsl As Func(Of String) = Function() String.Join("|", {7, 8, 15, 16}.Select(Function(c) backupForm.ListView1.Items(1).SubItems(c).Text))
+        Dim rstAndQsl As Func(Of String) = Function() String.Join("|", {7, 8, 15, 16}.Select(Function(c) backupForm.ListView1.FindItemWithText("JS1NEW", True, 0).SubItems(c).Text))
         Assert.Equal("|||", rstAndQsl())
         backupForm.Text7.Text = "PM95"
         backupForm.Command2.PerformClick()
-        Assert.Equal("JA1ABC JS1NEW", Calls(backupForm))
+        Assert.Equal({"JA1ABC", "JR1LNG", "JS1NEW"}, Calls(backupForm).Split(" "c).OrderBy(Function(c) c))
         Assert.Equal("|||", rstAndQsl())
     End Sub
 

@@ -68,6 +68,19 @@ Public Class LogEntryTests
     End Sub
 
     <Fact>
+    Public Sub ACommaTypedInABoxIsSavedAsAFullWidthComma()
+        Dim entry = OpenEntry()
+        entry.Text4.Text = "JA2BBB"
+        entry.Combo3.Text = "1,000"
+        entry.Text8.Text = "Gifu, Japan"
+        entry.Command2.PerformClick()
+        Dim fields = File.ReadAllLines(Path.Combine(AppDir, "klog.csv"))(1).Split(","c)
+        Assert.Equal(15, fields.Length)
+        Assert.Equal("1，000|Gifu， Japan", fields(5) & "|" & fields(10))
+        Assert.Equal("Gifu， Japan", Forms.Form2.ListView1.Items(1).SubItems(6).Text)
+    End Sub
+
+    <Fact>
     Public Sub EnterOnTheCallSignRecallsTheEarlierContact()
         Dim entry = OpenEntry()
         entry.Text4.Text = "ja1abc"

@@ -14,6 +14,13 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub ALineOfMoreThan17FieldsIsLoadedWithItsFirst17()
+        Start(Log & "2024/03/01,09:00,09:01,JR3AAA,21.2,100,SSB,21.2,SSB,PM74,Osaka,rig, ant,,59,59,N,N,x" & vbLf)
+        Assert.Equal("3", Forms.Form4.Label6.Text)
+        Assert.Equal("2024/03/01|09:00|09:01|JR3AAA| ant|PM74|Osaka||59|rig|21.2|SSB|21.2|SSB|100|59|N", Row(Forms.Form2.ListView1.Items(2)))
+    End Sub
+
+    <Fact>
     Public Sub DataWriteThenDataSetKeepsEveryLine()
         Dim main = Start(Log)
         main.List1.Items.Add("2024/03/01,09:00,09:01,JR3AAA,21.2,100,SSB,21.2,SSB,,,,")

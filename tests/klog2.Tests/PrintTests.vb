@@ -36,5 +36,6 @@ Public Class PrintTests
         Forms.Form6.Command1.PerformClick()
         Assert.Equal({"QSL_0001.png"}, Directory.GetFiles(AppDir, "QSL_*.png").Select(Function(f) Path.GetFileName(f)))
         Assert.Equal("JH2XYZ", klog2.Module1.YOU_CALL)
+        Assert.Equal("599", klog2.Module1.YOU_S_RST)
     End Sub
 End Class

@@ -58,18 +58,25 @@ Public Class StationLayoutTests
     Public Sub PositionBoxesTakeOnlyDigitsMinusPointAndControlKeys()
         Dim station = OpenStation()
         station.Command2.PerformClick()
-        For Each box As TextBox In {station.Text11, station.Text13, station.Text41, Forms.Form9.Text11, Forms.Form9.Text80, Forms.Form9.Text107, Forms.Form9.Text154}
-            For Each key In "0589-." & Chr(8)
-                Dim e As New KeyPressEventArgs(key)
-                Raise(box, "KeyPress", e)
-                Assert.False(e.Handled, box.Name & " " & key)
+        ' Under a Japanese locale Asc gives a full-width digit or kana a negative code.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ja-JP")
+        Try
+            For Each box As TextBox In {station.Text11, station.Text13, station.Text41, station.Text67, Forms.Form9.Text11, Forms.Form9.Text80, Forms.Form9.Text107, Forms.Form9.Text154}
+                For Each key In "0589-." & Chr(8)
+                    Dim e As New KeyPressEventArgs(key)
+                    Raise(box, "KeyPress", e)
+                    Assert.False(e.Handled, box.Name & " " & key)
+                Next
+                For Each key In "Aa/+ ,１ア"
+                    Dim e As New KeyPressEventArgs(key)
+                    Raise(box, "KeyPress", e)
+                    Assert.True(e.Handled, box.Name & " " & key)
+                Next
             Next
-            For Each key In "Aa/+ ,"
-                Dim e As New KeyPressEventArgs(key)
-                Raise(box, "KeyPress", e)
-                Assert.True(e.Handled, box.Name & " " & key)
-            Next
-        Next
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
@@ -103,6 +110,15 @@ Public Class StationLayoutTests
         station.Command3.PerformClick()
         Assert.True(Pixels(station, New Rectangle(40, 240, 120, 24), blue) > 20)
         Assert.Equal(0, Pixels(station, New Rectangle(40, 32, 120, 24), blue))
+        Assert.True(Pixels(station, New Rectangle(100, 126, 100, 4), black) > 100)
+
+        ' A line whose size box holds no positive number is left out of either layout.
+        Fill(station, "Text13=0", "Text16=", "Text43=0")
+        station.Command3.PerformClick()
+        Assert.Equal(0, Pixels(station, New Rectangle(40, 240, 120, 24), blue))
+        station.Option1.Checked = True
+        station.Command3.PerformClick()
+        Assert.Equal(0, Pixels(station, New Rectangle(40, 32, 120, 24), blue))
     End Sub
 
     <Fact>
@@ -128,6 +144,10 @@ Public Class StationLayoutTests
         Assert.Equal("相手局の送信ＲＳＴの行、カラム、ポイントを入力してください", save())
         Fill(station, "Text71=", "Text81=1")
         Assert.Equal("カード番号 の行、カラム、ポイントを入力してください", save())
+        Fill(station, "Text81=", "Text41=8", "Text42=5", "Text43=99999")
+        Assert.Equal("行、カラム、ポイントを数値で入力してください", save())
+        Fill(station, "Text43=16", "Text44=-", "Text45=5", "Text46=10")
+        Assert.Equal("行、カラム、ポイントを数値で入力してください", save())
         Assert.False(File.Exists(AppDir & "/klog.ini"))
         Assert.True(station.Visible)
     End Sub
@@ -178,6 +198,8 @@ Public Class StationLayoutTests
         Fill(fixedParts, "Text2=", "Text14=", "Text11=2", "Text12=3")
         Fill(fixedParts, "Text85=1")
         Assert.Equal({"ＬＩＮＥ２の始点、終点、線の太さを入力してください"}, Messages(Sub() fixedParts.Command1.PerformClick()))
+        Fill(fixedParts, "Text85=", "Text13=99999")
+        Assert.Equal({"行、カラム、ポイント、始点、終点、線の太さを数値で入力してください"}, Messages(Sub() fixedParts.Command1.PerformClick()))
         Assert.False(File.Exists(AppDir & "/klog.ini"))
         Assert.True(fixedParts.Visible)
     End Sub
