@@ -3,7 +3,6 @@ Option Explicit On
 Imports VB = Microsoft.VisualBasic
 Partial Friend Class Form8
 	Inherits System.Windows.Forms.Form
-#Region "Windows Form Designer generated code "
 	Friend WithEvents Picture1 As System.Windows.Forms.PictureBox
 
     Public Sub Picture1_Cls()
@@ -19,5 +18,4 @@ Partial Friend Class Form8
 
     End Sub
 
-#End Region 
 End Class

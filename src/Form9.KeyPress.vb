@@ -2,7 +2,6 @@ Option Strict Off
 Option Explicit On
 Partial Class Form9
 	Inherits System.Windows.Forms.Form
-#Region "Windows のフォーム デザイナで生成されたコード "
 	''' <summary>
 	''' Keystroke filter for one numeric field. Digits, '-', '.' and control characters reach the
 	''' box, and any other character beeps and is dropped. Every TextNN_KeyPress handler in this
@@ -819,5 +818,4 @@ Partial Class Form9
 			eventArgs.Handled = True
 		End If
 	End Sub
-#End Region
 End Class

@@ -1,8 +1,6 @@
 Partial Class Form9
     Inherits System.Windows.Forms.Form
 
-#Region "Windows フォーム デザイナで生成されたコード"
-
     ''' <summary>
     ''' Fills every text box on the form from klog.ini. Entries are handled one after another in a
     ''' fixed order: each is read, defaulted, then split from left to right. Every box is assigned
@@ -925,6 +923,5 @@ Partial Class Form9
         End If
 
     End Sub
-#End Region
 
 End Class
