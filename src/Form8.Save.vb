@@ -147,7 +147,7 @@ Partial Friend Class Form8
                 MsgBox("ＲＭＫＳ１の項目を入力してください")
                 Exit Sub
             Else
-1:              TMP_RMKS1 = ",,,"
+                TMP_RMKS1 = ",,,"
             End If
         End If
 

@@ -9,12 +9,12 @@ Partial Friend Class Form8
 
         'Clear line/circle/text
 
-        Dim blah3 As System.Drawing.Graphics
+        Dim g As System.Drawing.Graphics
 
-        blah3 = AutoGraphics(Me.Picture1)
+        g = AutoGraphics(Me.Picture1)
 
         ' Color.Empty has every ARGB channel at zero, so every pixel becomes transparent black.
-        blah3.Clear(System.Drawing.Color.Empty)
+        g.Clear(System.Drawing.Color.Empty)
 
     End Sub
 
