@@ -19,11 +19,10 @@ Friend Class Form5
 	
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
 		
-		Dim i, j As Short
+		Dim i As Short
 		Dim iData As String
 		Dim buff(17) As String
         Dim CSV_AD As String
-        Dim valueArray() As Integer
 		
 		ListView1.Items.Clear()
 		
@@ -111,12 +110,9 @@ Friend Class Form5
 			
 		Loop 
 		
-        ReDim valueArray(0)
-        valueArray(0) = 1
-		
 		' Closes file number 1, opened above. That number must be free when a search or load
 		' starts.
-		FileClose(valueArray)
+		FileClose(1)
 		
 		' Label5 is the hit count. Label6, the total, is set only when a file is loaded.
 		Label5.Text = CStr(ListView1.Items.Count)
@@ -132,7 +128,6 @@ Friend Class Form5
 		
 		Dim hit_buff As String
 		Dim str_buff As String
-		Dim hit_len As Short
 		
         'コールサイン
         If Text4.Text = "" Then
@@ -393,11 +388,10 @@ Friend Class Form5
     ''' </summary>
     Public Sub bk_data_read()
 		
-		Dim i, j As Short
+		Dim i As Short
 		Dim iData As String
 		Dim itm As System.Windows.Forms.ListViewItem
 		Dim buff(17) As String
-		Dim valueArray() As Integer
 		
 		' Reset before the file check, so a rejected file disables searching.
 		rec_cnt = 0
@@ -567,10 +561,7 @@ Friend Class Form5
 			
 		Loop 
 		Finally
-		ReDim valueArray(0)
-		valueArray(0) = 1
-		
-		FileClose(valueArray)
+		FileClose(1)
 		End Try
 		
 		Label5.Text = CStr(ListView1.Items.Count)
@@ -644,11 +635,8 @@ Friend Class Form5
 	End Sub
 	
 	Private Sub File1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles File1.SelectedIndexChanged
-		Dim FileNames As String
-		
 		'ファイル選択時に一覧にセットする
         'バックアップファイル一覧表示変更
-		FileNames = File1.Path
 		Label11.Text = File1.FileName
 		
         ' Selecting a file loads it immediately and starts the delayed sort.
@@ -697,11 +685,7 @@ Friend Class Form5
 	
 	Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
 		
-		Dim tmr As Single
-		
-		tmr = 5
-		
-		WaitTimer1(tmr)
+		WaitTimer1(5)
 		
 		Label7.Visible = False
 		Label7.Text = ""

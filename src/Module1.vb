@@ -504,7 +504,7 @@ Module Module1
     Public Sub data_set()
         ' Fills Form1.List1 with each raw line, unparsed. The count only decides whether the file
         ' is read at all.
-        Dim inx2, cnt, col_idx As Short
+        Dim cnt As Short
         Dim buf As String
 
 
@@ -525,8 +525,6 @@ Module Module1
         Do Until EOF(1)
             buf = LineInput(1)
             Form1.List1.Items.Add(buf)
-
-            inx2 = inx2 + 1
         Loop
         FileClose(1)
 end1:
@@ -537,7 +535,7 @@ end1:
         ' Loads every line of klog.csv into Form2.ListView1 and shows the row count on Form2 and
         ' Form4. Unlike GetCntCSV, it splits on every comma and ignores quotes, so a quoted comma
         ' shifts all later fields.
-        Dim inx, inx2, cnt, col_idx As Short
+        Dim inx, cnt As Short
         Dim buf As String
         ' Slots 1 to 17 hold the fields and slot 0 is unused. Each line starts with empty slots,
         ' and the array grows for a line of more than 17 fields, whose extra fields are not shown.
@@ -686,8 +684,6 @@ end1:
     Private Sub PRINT_EDIT()
         ' Prints one card from the user layout. Positions are in Locate units: column times 120
         ' twips, row times 240 twips.
-        Dim tms_x As Short
-
         ' Paper code 43 is the Japanese postcard, 100 x 148 mm. Orientation 1 is portrait.
         Printer.PaperSize = DMPAPER_JAPANESE_POSTCARD
         Printer.Orientation = 1
@@ -696,7 +692,6 @@ end1:
         Printer.FontSize = 12
         Printer.FontBold = True
 
-        tms_x = 10
         Call Locate(INF_CALL_COL, INF_CALL_GYOU, INF_CALL, INF_CALL_POINT)
         Call Locate(INF_ZIP_COL, INF_ZIP_GYOU, INF_ZIP, INF_ZIP_POINT)
         Call Locate(INF_ADR1_COL, INF_ADR1_GYOU, INF_ADR1, INF_ADR1_POINT)
