@@ -37,12 +37,12 @@ Partial Friend Class Form8
         ' suppressed keypress.
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        ' Asc(Chr(n)) is n here, so the limits are 32, 45, 57 and 47. The first range, 32 to 44,
-        ' covers space through ','. Anything above 57 ('9') covers letters and all later symbols.
+        ' The limits are 32, 45, 57 and 47. The first range, 32 to 44, covers space through ','.
+        ' Anything above 57 ('9') covers letters and all later symbols.
         ' 47 is '/', which sits between '.' (46) and '0' (48), so it must be excluded on its own.
         ' Asc gives a double-byte character, such as a full-width digit, a negative code.
         ' What passes: '-' (45), '.' (46), '0' to '9' (48 to 57), and codes 0 to 31.
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             ' The beep is the only feedback for a rejected key. The character never appears in the
             ' field.
             Beep()
@@ -62,7 +62,7 @@ Partial Friend Class Form8
     Private Sub Text12_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text12.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -77,7 +77,7 @@ Partial Friend Class Form8
     Private Sub Text13_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text13.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -92,7 +92,7 @@ Partial Friend Class Form8
     Private Sub Text14_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text14.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -107,7 +107,7 @@ Partial Friend Class Form8
     Private Sub Text15_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text15.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -122,7 +122,7 @@ Partial Friend Class Form8
     Private Sub Text16_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text16.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -137,7 +137,7 @@ Partial Friend Class Form8
     Private Sub Text17_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text17.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -152,7 +152,7 @@ Partial Friend Class Form8
     Private Sub Text18_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text18.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -167,7 +167,7 @@ Partial Friend Class Form8
     Private Sub Text19_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text19.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -182,7 +182,7 @@ Partial Friend Class Form8
     Private Sub Text20_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text20.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -197,7 +197,7 @@ Partial Friend Class Form8
     Private Sub Text21_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text21.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -212,7 +212,7 @@ Partial Friend Class Form8
     Private Sub Text22_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text22.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -227,7 +227,7 @@ Partial Friend Class Form8
     Private Sub Text23_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text23.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -242,7 +242,7 @@ Partial Friend Class Form8
     Private Sub Text24_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text24.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -257,7 +257,7 @@ Partial Friend Class Form8
     Private Sub Text25_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text25.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -272,7 +272,7 @@ Partial Friend Class Form8
     Private Sub Text26_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text26.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -287,7 +287,7 @@ Partial Friend Class Form8
     Private Sub Text27_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text27.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -302,7 +302,7 @@ Partial Friend Class Form8
     Private Sub Text28_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text28.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -317,7 +317,7 @@ Partial Friend Class Form8
     Private Sub Text29_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text29.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -332,7 +332,7 @@ Partial Friend Class Form8
     Private Sub Text30_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text30.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -347,7 +347,7 @@ Partial Friend Class Form8
     Private Sub Text31_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text31.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -362,7 +362,7 @@ Partial Friend Class Form8
     Private Sub Text32_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text32.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -377,7 +377,7 @@ Partial Friend Class Form8
     Private Sub Text33_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text33.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -392,7 +392,7 @@ Partial Friend Class Form8
     Private Sub Text34_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text34.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -407,7 +407,7 @@ Partial Friend Class Form8
     Private Sub Text35_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text35.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -422,7 +422,7 @@ Partial Friend Class Form8
     Private Sub Text36_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text36.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -437,7 +437,7 @@ Partial Friend Class Form8
     Private Sub Text37_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text37.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -452,7 +452,7 @@ Partial Friend Class Form8
     Private Sub Text38_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text38.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -467,7 +467,7 @@ Partial Friend Class Form8
     Private Sub Text39_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text39.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -482,7 +482,7 @@ Partial Friend Class Form8
     Private Sub Text40_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text40.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -497,7 +497,7 @@ Partial Friend Class Form8
     Private Sub Text41_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text41.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -512,7 +512,7 @@ Partial Friend Class Form8
     Private Sub Text42_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text42.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -527,7 +527,7 @@ Partial Friend Class Form8
     Private Sub Text43_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text43.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -542,7 +542,7 @@ Partial Friend Class Form8
     Private Sub Text44_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text44.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -557,7 +557,7 @@ Partial Friend Class Form8
     Private Sub Text45_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text45.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -572,7 +572,7 @@ Partial Friend Class Form8
     Private Sub Text46_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text46.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -587,7 +587,7 @@ Partial Friend Class Form8
     Private Sub Text47_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text47.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -602,7 +602,7 @@ Partial Friend Class Form8
     Private Sub Text48_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text48.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -617,7 +617,7 @@ Partial Friend Class Form8
     Private Sub Text49_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text49.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -632,7 +632,7 @@ Partial Friend Class Form8
     Private Sub Text50_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text50.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -647,7 +647,7 @@ Partial Friend Class Form8
     Private Sub Text51_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text51.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -662,7 +662,7 @@ Partial Friend Class Form8
     Private Sub Text52_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text52.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -677,7 +677,7 @@ Partial Friend Class Form8
     Private Sub Text53_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text53.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -692,7 +692,7 @@ Partial Friend Class Form8
     Private Sub Text54_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text54.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -707,7 +707,7 @@ Partial Friend Class Form8
     Private Sub Text55_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text55.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -722,7 +722,7 @@ Partial Friend Class Form8
     Private Sub Text56_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text56.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -737,7 +737,7 @@ Partial Friend Class Form8
     Private Sub Text57_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text57.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -752,7 +752,7 @@ Partial Friend Class Form8
     Private Sub Text58_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text58.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -767,7 +767,7 @@ Partial Friend Class Form8
     Private Sub Text59_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text59.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -782,7 +782,7 @@ Partial Friend Class Form8
     Private Sub Text60_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text60.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -797,7 +797,7 @@ Partial Friend Class Form8
     Private Sub Text61_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text61.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -812,7 +812,7 @@ Partial Friend Class Form8
     Private Sub Text62_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text62.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -827,7 +827,7 @@ Partial Friend Class Form8
     Private Sub Text63_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text63.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -842,7 +842,7 @@ Partial Friend Class Form8
     Private Sub Text64_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text64.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -857,7 +857,7 @@ Partial Friend Class Form8
     Private Sub Text65_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text65.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
@@ -872,7 +872,7 @@ Partial Friend Class Form8
     Private Sub Text66_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text66.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If (KeyAscii >= Asc(Chr(32)) And KeyAscii < Asc(Chr(45))) Or (KeyAscii > Asc(Chr(57))) Or KeyAscii = Asc(Chr(47)) Or KeyAscii < 0 Then
+        If (KeyAscii >= 32 And KeyAscii < 45) Or KeyAscii > 57 Or KeyAscii = 47 Or KeyAscii < 0 Then
             Beep()
             KeyAscii = 0
         End If
