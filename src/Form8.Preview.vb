@@ -123,10 +123,10 @@ Partial Friend Class Form8
             Else
                 cPen.Width = 1.0!
             End If
-            xx = CSng(i * 8)
+            xx = i * col_x
             yy = 0
-            xx2 = CSng(i * 8)
-            yy2 = CSng(Picture1.Height)
+            xx2 = i * col_x
+            yy2 = Picture1.Height
 
             gr.DrawLine(cPen, xx, yy, xx2, yy2)
         Next i
@@ -139,9 +139,9 @@ Partial Friend Class Form8
                 cPen.Width = 1.0!
             End If
             xx = 0
-            yy = CSng(i * 16)
-            xx2 = CSng(Picture1.Width)
-            yy2 = CSng(i * 16)
+            yy = i * col_y
+            xx2 = Picture1.Width
+            yy2 = i * col_y
 
             gr.DrawLine(cPen, xx, yy, xx2, yy2)
         Next i
@@ -172,12 +172,12 @@ Partial Friend Class Form8
             Dim myFont As Font
             ' Val yields 0 for empty or non-numeric text, and Font rejects a size of 0 or less. So
             ' a line is drawn only when its size box holds a positive number.
-            fontsize = CSng(Val(Text13.Text))
+            fontsize = Val(Text13.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
             ' Converts a cell to pixels: column 10, row 3 gives x = 80, y = 48, matching the grid
             ' cells.
-            x0 = CSng((8 * Val(Text12.Text)))
-            y0 = CSng((16 * Val(Text11.Text)))
+            x0 = col_x * Val(Text12.Text)
+            y0 = col_y * Val(Text11.Text)
             gr.DrawString(Text1.Text, myFont, Brush0, x0, y0)
 
             ' Each font is released right after its single DrawString.
@@ -188,10 +188,10 @@ Partial Friend Class Form8
         If Text2.Text <> "" And Val(Text16.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text16.Text))
+            fontsize = Val(Text16.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text15.Text)))
-            y0 = CSng((16 * Val(Text14.Text)))
+            x0 = col_x * Val(Text15.Text)
+            y0 = col_y * Val(Text14.Text)
 
             gr.DrawString(Text2.Text, myFont, Brush0, x0, y0)
             myFont.Dispose()
@@ -200,10 +200,10 @@ Partial Friend Class Form8
         If Text3.Text <> "" And Val(Text19.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text19.Text))
+            fontsize = Val(Text19.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text18.Text)))
-            y0 = CSng((16 * Val(Text17.Text)))
+            x0 = col_x * Val(Text18.Text)
+            y0 = col_y * Val(Text17.Text)
             gr.DrawString(Text3.Text, myFont, Brush0, x0, y0)
 
             myFont.Dispose()
@@ -212,10 +212,10 @@ Partial Friend Class Form8
         If Text4.Text <> "" And Val(Text22.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text22.Text))
+            fontsize = Val(Text22.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text21.Text)))
-            y0 = CSng((16 * Val(Text20.Text)))
+            x0 = col_x * Val(Text21.Text)
+            y0 = col_y * Val(Text20.Text)
             gr.DrawString(Text4.Text, myFont, Brush0, x0, y0)
 
             myFont.Dispose()
@@ -224,10 +224,10 @@ Partial Friend Class Form8
         If Text5.Text <> "" And Val(Text25.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text25.Text))
+            fontsize = Val(Text25.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text24.Text)))
-            y0 = CSng((16 * Val(Text23.Text)))
+            x0 = col_x * Val(Text24.Text)
+            y0 = col_y * Val(Text23.Text)
 
 
             gr.DrawString(Text5.Text, myFont, Brush0, x0, y0)
@@ -237,10 +237,10 @@ Partial Friend Class Form8
         If Text6.Text <> "" And Val(Text28.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text28.Text))
+            fontsize = Val(Text28.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text27.Text)))
-            y0 = CSng((16 * Val(Text26.Text)))
+            x0 = col_x * Val(Text27.Text)
+            y0 = col_y * Val(Text26.Text)
 
             gr.DrawString(Text6.Text, myFont, Brush0, x0, y0)
             myFont.Dispose()
@@ -249,10 +249,10 @@ Partial Friend Class Form8
         If Text7.Text <> "" And Val(Text31.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text31.Text))
+            fontsize = Val(Text31.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text30.Text)))
-            y0 = CSng((16 * Val(Text29.Text)))
+            x0 = col_x * Val(Text30.Text)
+            y0 = col_y * Val(Text29.Text)
 
             gr.DrawString(Text7.Text, myFont, Brush0, x0, y0)
             myFont.Dispose()
@@ -261,10 +261,10 @@ Partial Friend Class Form8
         If Text8.Text <> "" And Val(Text34.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text34.Text))
+            fontsize = Val(Text34.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text33.Text)))
-            y0 = CSng((16 * Val(Text32.Text)))
+            x0 = col_x * Val(Text33.Text)
+            y0 = col_y * Val(Text32.Text)
 
             gr.DrawString(Text8.Text, myFont, Brush0, x0, y0)
             myFont.Dispose()
@@ -274,10 +274,10 @@ Partial Friend Class Form8
         If Text9.Text <> "" And Val(Text37.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text37.Text))
+            fontsize = Val(Text37.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text36.Text)))
-            y0 = CSng((16 * Val(Text35.Text)))
+            x0 = col_x * Val(Text36.Text)
+            y0 = col_y * Val(Text35.Text)
 
             gr.DrawString(Text9.Text, myFont, Brush0, x0, y0)
             myFont.Dispose()
@@ -286,10 +286,10 @@ Partial Friend Class Form8
         If Text10.Text <> "" And Val(Text40.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text40.Text))
+            fontsize = Val(Text40.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text39.Text)))
-            y0 = CSng((16 * Val(Text38.Text)))
+            x0 = col_x * Val(Text39.Text)
+            y0 = col_y * Val(Text38.Text)
 
             gr.DrawString(Text10.Text, myFont, Brush0, x0, y0)
             myFont.Dispose()
@@ -317,10 +317,10 @@ Partial Friend Class Form8
         If IsNumeric(Text43.Text) And Val(Text43.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text43.Text))
+            fontsize = Val(Text43.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text42.Text)))
-            y0 = CSng((16 * Val(Text41.Text)))
+            x0 = col_x * Val(Text42.Text)
+            y0 = col_y * Val(Text41.Text)
             gr.DrawString("ＸＸ０ＸＸＸ", myFont, Brush0, x0, y0)
             myFont.Dispose()
 
@@ -383,10 +383,10 @@ Partial Friend Class Form8
         If IsNumeric(Text46.Text) And Val(Text46.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text46.Text))
+            fontsize = Val(Text46.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text45.Text)))
-            y0 = CSng((16 * Val(Text44.Text)))
+            x0 = col_x * Val(Text45.Text)
+            y0 = col_y * Val(Text44.Text)
             gr.DrawString("xxyy/mm/dd", myFont, Brush0, x0, y0)
             myFont.Dispose()
         End If
@@ -394,10 +394,10 @@ Partial Friend Class Form8
         If IsNumeric(Text49.Text) And Val(Text49.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text49.Text))
+            fontsize = Val(Text49.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text48.Text)))
-            y0 = CSng((16 * Val(Text47.Text)))
+            x0 = col_x * Val(Text48.Text)
+            y0 = col_y * Val(Text47.Text)
             gr.DrawString("HH:MM", myFont, Brush0, x0, y0)
             myFont.Dispose()
         End If
@@ -405,10 +405,10 @@ Partial Friend Class Form8
         If IsNumeric(Text52.Text) And Val(Text52.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text52.Text))
+            fontsize = Val(Text52.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text51.Text)))
-            y0 = CSng((16 * Val(Text50.Text)))
+            x0 = col_x * Val(Text51.Text)
+            y0 = col_y * Val(Text50.Text)
             gr.DrawString("QRA-(名前)", myFont, Brush0, x0, y0)
             myFont.Dispose()
         End If
@@ -416,10 +416,10 @@ Partial Friend Class Form8
         If IsNumeric(Text55.Text) And Val(Text55.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text55.Text))
+            fontsize = Val(Text55.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text54.Text)))
-            y0 = CSng((16 * Val(Text53.Text)))
+            x0 = col_x * Val(Text54.Text)
+            y0 = col_y * Val(Text53.Text)
             gr.DrawString("QTH-(地名)", myFont, Brush0, x0, y0)
             myFont.Dispose()
         End If
@@ -427,10 +427,10 @@ Partial Friend Class Form8
         If IsNumeric(Text58.Text) And Val(Text58.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text58.Text))
+            fontsize = Val(Text58.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text57.Text)))
-            y0 = CSng((16 * Val(Text56.Text)))
+            x0 = col_x * Val(Text57.Text)
+            y0 = col_y * Val(Text56.Text)
             gr.DrawString("衛星名", myFont, Brush0, x0, y0)
             myFont.Dispose()
         End If
@@ -439,10 +439,10 @@ Partial Friend Class Form8
         If IsNumeric(Text61.Text) And Val(Text61.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text61.Text))
+            fontsize = Val(Text61.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text60.Text)))
-            y0 = CSng((16 * Val(Text59.Text)))
+            x0 = col_x * Val(Text60.Text)
+            y0 = col_y * Val(Text59.Text)
             gr.DrawString("144", myFont, Brush0, x0, y0)
             myFont.Dispose()
         End If
@@ -450,10 +450,10 @@ Partial Friend Class Form8
         If IsNumeric(Text64.Text) And Val(Text64.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text64.Text))
+            fontsize = Val(Text64.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text63.Text)))
-            y0 = CSng((16 * Val(Text62.Text)))
+            x0 = col_x * Val(Text63.Text)
+            y0 = col_y * Val(Text62.Text)
             gr.DrawString("USB", myFont, Brush0, x0, y0)
             myFont.Dispose()
         End If
@@ -461,10 +461,10 @@ Partial Friend Class Form8
         If IsNumeric(Text67.Text) And Val(Text67.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text67.Text))
+            fontsize = Val(Text67.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text66.Text)))
-            y0 = CSng((16 * Val(Text65.Text)))
+            x0 = col_x * Val(Text66.Text)
+            y0 = col_y * Val(Text65.Text)
             gr.DrawString("435", myFont, Brush0, x0, y0)
             myFont.Dispose()
         End If
@@ -473,10 +473,10 @@ Partial Friend Class Form8
         If IsNumeric(Text70.Text) And Val(Text70.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text70.Text))
+            fontsize = Val(Text70.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text69.Text)))
-            y0 = CSng((16 * Val(Text68.Text)))
+            x0 = col_x * Val(Text69.Text)
+            y0 = col_y * Val(Text68.Text)
             gr.DrawString("USB", myFont, Brush0, x0, y0)
             myFont.Dispose()
         End If
@@ -484,10 +484,10 @@ Partial Friend Class Form8
         If IsNumeric(Text73.Text) And Val(Text73.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text73.Text))
+            fontsize = Val(Text73.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text72.Text)))
-            y0 = CSng((16 * Val(Text71.Text)))
+            x0 = col_x * Val(Text72.Text)
+            y0 = col_y * Val(Text71.Text)
             gr.DrawString("RST", myFont, Brush0, x0, y0)
             myFont.Dispose()
         End If
@@ -495,10 +495,10 @@ Partial Friend Class Form8
         If IsNumeric(Text76.Text) And Val(Text76.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text76.Text))
+            fontsize = Val(Text76.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text75.Text)))
-            y0 = CSng((16 * Val(Text74.Text)))
+            x0 = col_x * Val(Text75.Text)
+            y0 = col_y * Val(Text74.Text)
             gr.DrawString("200W", myFont, Brush0, x0, y0)
             myFont.Dispose()
         End If
@@ -506,10 +506,10 @@ Partial Friend Class Form8
         If IsNumeric(Text79.Text) And Val(Text79.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text79.Text))
+            fontsize = Val(Text79.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text78.Text)))
-            y0 = CSng((16 * Val(Text77.Text)))
+            x0 = col_x * Val(Text78.Text)
+            y0 = col_y * Val(Text77.Text)
             gr.DrawString("備考：ＴＮＸ　ＮＩＣＥ　ＱＳＯ", myFont, Brush0, x0, y0)
             myFont.Dispose()
         End If
@@ -518,10 +518,10 @@ Partial Friend Class Form8
         If IsNumeric(Text83.Text) And Val(Text83.Text) > 0 Then
             Dim fontsize As Single
             Dim myFont As Font
-            fontsize = CSng(Val(Text83.Text))
+            fontsize = Val(Text83.Text)
             myFont = New Font("ＭＳ 明朝", fontsize, System.Drawing.FontStyle.Regular)
-            x0 = CSng((8 * Val(Text82.Text)))
-            y0 = CSng((16 * Val(Text81.Text)))
+            x0 = col_x * Val(Text82.Text)
+            y0 = col_y * Val(Text81.Text)
             gr.DrawString("12345", myFont, Brush0, x0, y0)
             myFont.Dispose()
         End If

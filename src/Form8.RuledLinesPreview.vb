@@ -31,8 +31,8 @@ Partial Friend Class Form8
             Myfont = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
             ' One column is 8 pixels and one row is 16, so column 10, row 3 puts the text's
             ' top-left corner at (80, 48).
-            xs = Val(TMP_TXT1_COL) * 8
-            YS = Val(TMP_TXT1_GYOU) * 16
+            xs = Val(TMP_TXT1_COL) * col_x
+            YS = Val(TMP_TXT1_GYOU) * col_y
             g.DrawString(TMP_TXT1_TXT, Myfont, MyBrush, xs, YS)
             ' Each font is disposed right after its single DrawString, and no font is shared
             ' between items.
@@ -43,8 +43,8 @@ Partial Friend Class Form8
             Dim a As Single = Val(TMP_TXT2_POINT)
             Dim Myfont2 As System.Drawing.Font
             Myfont2 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
-            xs = Val(TMP_TXT2_COL) * 8
-            YS = Val(TMP_TXT2_GYOU) * 16
+            xs = Val(TMP_TXT2_COL) * col_x
+            YS = Val(TMP_TXT2_GYOU) * col_y
             g.DrawString(TMP_TXT2_TXT, Myfont2, MyBrush, xs, YS)
             Myfont2.Dispose()
         End If
@@ -53,8 +53,8 @@ Partial Friend Class Form8
             Dim a As Single = Val(TMP_TXT3_POINT)
             Dim Myfont3 As System.Drawing.Font
             Myfont3 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
-            xs = Val(TMP_TXT3_COL) * 8
-            YS = Val(TMP_TXT3_GYOU) * 16
+            xs = Val(TMP_TXT3_COL) * col_x
+            YS = Val(TMP_TXT3_GYOU) * col_y
             g.DrawString(TMP_TXT3_TXT, Myfont3, MyBrush, xs, YS)
             Myfont3.Dispose()
         End If
@@ -63,8 +63,8 @@ Partial Friend Class Form8
             Dim a As Single = Val(TMP_TXT4_POINT)
             Dim Myfont4 As System.Drawing.Font
             Myfont4 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
-            xs = Val(TMP_TXT4_COL) * 8
-            YS = Val(TMP_TXT4_GYOU) * 16
+            xs = Val(TMP_TXT4_COL) * col_x
+            YS = Val(TMP_TXT4_GYOU) * col_y
             g.DrawString(TMP_TXT4_TXT, Myfont4, MyBrush, xs, YS)
             Myfont4.Dispose()
         End If
@@ -72,8 +72,8 @@ Partial Friend Class Form8
             Dim a As Single = Val(TMP_TXT5_POINT)
             Dim Myfont5 As System.Drawing.Font
             Myfont5 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
-            xs = Val(TMP_TXT5_COL) * 8
-            YS = Val(TMP_TXT5_GYOU) * 16
+            xs = Val(TMP_TXT5_COL) * col_x
+            YS = Val(TMP_TXT5_GYOU) * col_y
             g.DrawString(TMP_TXT5_TXT, Myfont5, MyBrush, xs, YS)
             Myfont5.Dispose()
         End If
@@ -81,8 +81,8 @@ Partial Friend Class Form8
             Dim a As Single = Val(TMP_TXT6_POINT)
             Dim Myfont6 As System.Drawing.Font
             Myfont6 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
-            xs = Val(TMP_TXT6_COL) * 8
-            YS = Val(TMP_TXT6_GYOU) * 16
+            xs = Val(TMP_TXT6_COL) * col_x
+            YS = Val(TMP_TXT6_GYOU) * col_y
             g.DrawString(TMP_TXT6_TXT, Myfont6, MyBrush, xs, YS)
             Myfont6.Dispose()
         End If
@@ -91,8 +91,8 @@ Partial Friend Class Form8
             Dim a As Single = Val(TMP_TXT7_POINT)
             Dim Myfont7 As System.Drawing.Font
             Myfont7 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
-            xs = Val(TMP_TXT7_COL) * 8
-            YS = Val(TMP_TXT7_GYOU) * 16
+            xs = Val(TMP_TXT7_COL) * col_x
+            YS = Val(TMP_TXT7_GYOU) * col_y
             g.DrawString(TMP_TXT7_TXT, Myfont7, MyBrush, xs, YS)
             Myfont7.Dispose()
         End If
@@ -100,8 +100,8 @@ Partial Friend Class Form8
             Dim a As Single = Val(TMP_TXT8_POINT)
             Dim Myfont8 As System.Drawing.Font
             Myfont8 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
-            xs = Val(TMP_TXT8_COL) * 8
-            YS = Val(TMP_TXT8_GYOU) * 16
+            xs = Val(TMP_TXT8_COL) * col_x
+            YS = Val(TMP_TXT8_GYOU) * col_y
             g.DrawString(TMP_TXT8_TXT, Myfont8, MyBrush, xs, YS)
             Myfont8.Dispose()
         End If
@@ -109,8 +109,8 @@ Partial Friend Class Form8
             Dim a As Single = Val(TMP_TXT9_POINT)
             Dim Myfont9 As System.Drawing.Font
             Myfont9 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
-            xs = Val(TMP_TXT9_COL) * 8
-            YS = Val(TMP_TXT9_GYOU) * 16
+            xs = Val(TMP_TXT9_COL) * col_x
+            YS = Val(TMP_TXT9_GYOU) * col_y
             g.DrawString(TMP_TXT9_TXT, Myfont9, MyBrush, xs, YS)
             Myfont9.Dispose()
         End If
@@ -118,8 +118,8 @@ Partial Friend Class Form8
             Dim a As Single = Val(TMP_TXT10_POINT)
             Dim Myfont10 As System.Drawing.Font
             Myfont10 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
-            xs = Val(TMP_TXT10_COL) * 8
-            YS = Val(TMP_TXT10_GYOU) * 16
+            xs = Val(TMP_TXT10_COL) * col_x
+            YS = Val(TMP_TXT10_GYOU) * col_y
             g.DrawString(TMP_TXT10_TXT, Myfont10, MyBrush, xs, YS)
             Myfont10.Dispose()
         End If
@@ -136,128 +136,128 @@ Partial Friend Class Form8
             ' One pen serves all fifteen lines. Its Width is set inside each block just before
             ' drawing, so a skipped line cannot leave a wrong width on a later one.
             MyPen.Width = Val(LINE1_T)
-            xs = Val(LINE1_S_COL) * 8
-            YS = Val(LINE1_S_GYOU) * 16
-            xe = Val(LINE1_E_COL) * 8
-            ye = Val(LINE1_E_GYOU) * 16
+            xs = Val(LINE1_S_COL) * col_x
+            YS = Val(LINE1_S_GYOU) * col_y
+            xe = Val(LINE1_E_COL) * col_x
+            ye = Val(LINE1_E_GYOU) * col_y
             g.DrawLine(MyPen, xs, YS, xe, ye)
         End If
         If IsNumeric(LINE2_T) And Val(LINE2_T) > 0 Then
             MyPen.Width = Val(LINE2_T)
-            xs = Val(LINE2_S_COL) * 8
-            YS = Val(LINE2_S_GYOU) * 16
-            xe = Val(LINE2_E_COL) * 8
-            ye = Val(LINE2_E_GYOU) * 16
+            xs = Val(LINE2_S_COL) * col_x
+            YS = Val(LINE2_S_GYOU) * col_y
+            xe = Val(LINE2_E_COL) * col_x
+            ye = Val(LINE2_E_GYOU) * col_y
             g.DrawLine(MyPen, xs, YS, xe, ye)
         End If
 
         If IsNumeric(LINE3_T) And Val(LINE3_T) > 0 Then
             MyPen.Width = Val(LINE3_T)
-            xs = Val(LINE3_S_COL) * 8
-            YS = Val(LINE3_S_GYOU) * 16
-            xe = Val(LINE3_E_COL) * 8
-            ye = Val(LINE3_E_GYOU) * 16
+            xs = Val(LINE3_S_COL) * col_x
+            YS = Val(LINE3_S_GYOU) * col_y
+            xe = Val(LINE3_E_COL) * col_x
+            ye = Val(LINE3_E_GYOU) * col_y
             g.DrawLine(MyPen, xs, YS, xe, ye)
         End If
 
         If IsNumeric(LINE4_T) And Val(LINE4_T) > 0 Then
             MyPen.Width = Val(LINE4_T)
-            xs = Val(LINE4_S_COL) * 8
-            YS = Val(LINE4_S_GYOU) * 16
-            xe = Val(LINE4_E_COL) * 8
-            ye = Val(LINE4_E_GYOU) * 16
+            xs = Val(LINE4_S_COL) * col_x
+            YS = Val(LINE4_S_GYOU) * col_y
+            xe = Val(LINE4_E_COL) * col_x
+            ye = Val(LINE4_E_GYOU) * col_y
             g.DrawLine(MyPen, xs, YS, xe, ye)
         End If
 
         If IsNumeric(LINE5_T) And Val(LINE5_T) > 0 Then
             MyPen.Width = Val(LINE5_T)
-            xs = Val(LINE5_S_COL) * 8
-            YS = Val(LINE5_S_GYOU) * 16
-            xe = Val(LINE5_E_COL) * 8
-            ye = Val(LINE5_E_GYOU) * 16
+            xs = Val(LINE5_S_COL) * col_x
+            YS = Val(LINE5_S_GYOU) * col_y
+            xe = Val(LINE5_E_COL) * col_x
+            ye = Val(LINE5_E_GYOU) * col_y
             g.DrawLine(MyPen, xs, YS, xe, ye)
         End If
 
         If IsNumeric(LINE6_T) And Val(LINE6_T) > 0 Then
             MyPen.Width = Val(LINE6_T)
-            xs = Val(LINE6_S_COL) * 8
-            YS = Val(LINE6_S_GYOU) * 16
-            xe = Val(LINE6_E_COL) * 8
-            ye = Val(LINE6_E_GYOU) * 16
+            xs = Val(LINE6_S_COL) * col_x
+            YS = Val(LINE6_S_GYOU) * col_y
+            xe = Val(LINE6_E_COL) * col_x
+            ye = Val(LINE6_E_GYOU) * col_y
             g.DrawLine(MyPen, xs, YS, xe, ye)
         End If
 
         If IsNumeric(LINE7_T) And Val(LINE7_T) > 0 Then
             MyPen.Width = Val(LINE7_T)
-            xs = Val(LINE7_S_COL) * 8
-            YS = Val(LINE7_S_GYOU) * 16
-            xe = Val(LINE7_E_COL) * 8
-            ye = Val(LINE7_E_GYOU) * 16
+            xs = Val(LINE7_S_COL) * col_x
+            YS = Val(LINE7_S_GYOU) * col_y
+            xe = Val(LINE7_E_COL) * col_x
+            ye = Val(LINE7_E_GYOU) * col_y
             g.DrawLine(MyPen, xs, YS, xe, ye)
         End If
 
         If IsNumeric(LINE8_T) And Val(LINE8_T) > 0 Then
             MyPen.Width = Val(LINE8_T)
-            xs = Val(LINE8_S_COL) * 8
-            YS = Val(LINE8_S_GYOU) * 16
-            xe = Val(LINE8_E_COL) * 8
-            ye = Val(LINE8_E_GYOU) * 16
+            xs = Val(LINE8_S_COL) * col_x
+            YS = Val(LINE8_S_GYOU) * col_y
+            xe = Val(LINE8_E_COL) * col_x
+            ye = Val(LINE8_E_GYOU) * col_y
             g.DrawLine(MyPen, xs, YS, xe, ye)
         End If
         If IsNumeric(LINE9_T) And Val(LINE9_T) > 0 Then
             MyPen.Width = Val(LINE9_T)
-            xs = Val(LINE9_S_COL) * 8
-            YS = Val(LINE9_S_GYOU) * 16
-            xe = Val(LINE9_E_COL) * 8
-            ye = Val(LINE9_E_GYOU) * 16
+            xs = Val(LINE9_S_COL) * col_x
+            YS = Val(LINE9_S_GYOU) * col_y
+            xe = Val(LINE9_E_COL) * col_x
+            ye = Val(LINE9_E_GYOU) * col_y
             g.DrawLine(MyPen, xs, YS, xe, ye)
         End If
         If IsNumeric(LINE10_T) And Val(LINE10_T) > 0 Then
             MyPen.Width = Val(LINE10_T)
-            xs = Val(LINE10_S_COL) * 8
-            YS = Val(LINE10_S_GYOU) * 16
-            xe = Val(LINE10_E_COL) * 8
-            ye = Val(LINE10_E_GYOU) * 16
+            xs = Val(LINE10_S_COL) * col_x
+            YS = Val(LINE10_S_GYOU) * col_y
+            xe = Val(LINE10_E_COL) * col_x
+            ye = Val(LINE10_E_GYOU) * col_y
             g.DrawLine(MyPen, xs, YS, xe, ye)
         End If
         If IsNumeric(LINE11_T) And Val(LINE11_T) > 0 Then
             MyPen.Width = Val(LINE11_T)
-            xs = Val(LINE11_S_COL) * 8
-            YS = Val(LINE11_S_GYOU) * 16
-            xe = Val(LINE11_E_COL) * 8
-            ye = Val(LINE11_E_GYOU) * 16
+            xs = Val(LINE11_S_COL) * col_x
+            YS = Val(LINE11_S_GYOU) * col_y
+            xe = Val(LINE11_E_COL) * col_x
+            ye = Val(LINE11_E_GYOU) * col_y
             g.DrawLine(MyPen, xs, YS, xe, ye)
         End If
         If IsNumeric(LINE12_T) And Val(LINE12_T) > 0 Then
             MyPen.Width = Val(LINE12_T)
-            xs = Val(LINE12_S_COL) * 8
-            YS = Val(LINE12_S_GYOU) * 16
-            xe = Val(LINE12_E_COL) * 8
-            ye = Val(LINE12_E_GYOU) * 16
+            xs = Val(LINE12_S_COL) * col_x
+            YS = Val(LINE12_S_GYOU) * col_y
+            xe = Val(LINE12_E_COL) * col_x
+            ye = Val(LINE12_E_GYOU) * col_y
             g.DrawLine(MyPen, xs, YS, xe, ye)
         End If
         If IsNumeric(LINE13_T) And Val(LINE13_T) > 0 Then
             MyPen.Width = Val(LINE13_T)
-            xs = Val(LINE13_S_COL) * 8
-            YS = Val(LINE13_S_GYOU) * 16
-            xe = Val(LINE13_E_COL) * 8
-            ye = Val(LINE13_E_GYOU) * 16
+            xs = Val(LINE13_S_COL) * col_x
+            YS = Val(LINE13_S_GYOU) * col_y
+            xe = Val(LINE13_E_COL) * col_x
+            ye = Val(LINE13_E_GYOU) * col_y
             g.DrawLine(MyPen, xs, YS, xe, ye)
         End If
         If IsNumeric(LINE14_T) And Val(LINE14_T) > 0 Then
             MyPen.Width = Val(LINE14_T)
-            xs = Val(LINE14_S_COL) * 8
-            YS = Val(LINE14_S_GYOU) * 16
-            xe = Val(LINE14_E_COL) * 8
-            ye = Val(LINE14_E_GYOU) * 16
+            xs = Val(LINE14_S_COL) * col_x
+            YS = Val(LINE14_S_GYOU) * col_y
+            xe = Val(LINE14_E_COL) * col_x
+            ye = Val(LINE14_E_GYOU) * col_y
             g.DrawLine(MyPen, xs, YS, xe, ye)
         End If
         If IsNumeric(LINE15_T) And Val(LINE15_T) > 0 Then
             MyPen.Width = Val(LINE15_T)
-            xs = Val(LINE15_S_COL) * 8
-            YS = Val(LINE15_S_GYOU) * 16
-            xe = Val(LINE15_E_COL) * 8
-            ye = Val(LINE15_E_GYOU) * 16
+            xs = Val(LINE15_S_COL) * col_x
+            YS = Val(LINE15_S_GYOU) * col_y
+            xe = Val(LINE15_E_COL) * col_x
+            ye = Val(LINE15_E_GYOU) * col_y
             g.DrawLine(MyPen, xs, YS, xe, ye)
         End If
         MyPen.Dispose()

@@ -19,7 +19,7 @@ Partial Friend Class Form8
             ' The field is drawn only when Text13 holds a positive number, because Val returns 0
             ' for empty or non-numeric text and a Font of size 0 throws ArgumentException. The same
             ' holds for Text16, Text19 and Text22 below.
-            Dim font_size As Single = CSng(Val(Text13.Text))
+            Dim font_size As Single = Val(Text13.Text)
             roma = New Font("ＭＳ 明朝", font_size)
             pic_x = 40
             pic_y = 15 * 16
@@ -30,7 +30,7 @@ Partial Friend Class Form8
         End If
 
         If Text2.Text <> "" And Val(Text16.Text) > 0 Then
-            Dim font_size As Single = CSng(Val(Text16.Text))
+            Dim font_size As Single = Val(Text16.Text)
             roma = New Font("ＭＳ 明朝", font_size)
             pic_x = 40
             pic_y = 16 * 16
@@ -41,8 +41,8 @@ Partial Friend Class Form8
         If Text3.Text <> "" And Val(Text19.Text) > 0 Then
             ' This resizes the picture box's own font, which stays changed after this method
             ' returns. The text itself is drawn with roma, not with Picture1.Font.
-            Me.Picture1.Font = Microsoft.VisualBasic.Compatibility.VB6.Support.FontChangeSize(Me.Picture1.Font, CSng(Val(Text19.Text)))
-            Dim font_size As Single = CSng(Val(Text19.Text))
+            Me.Picture1.Font = Microsoft.VisualBasic.Compatibility.VB6.Support.FontChangeSize(Me.Picture1.Font, Val(Text19.Text))
+            Dim font_size As Single = Val(Text19.Text)
             roma = New Font("ＭＳ 明朝", font_size)
             ' Text2 and Text3 share row 16, with Text3 starting at x = 104. Text1 and Text5
             ' likewise share row 15, at x = 40 and x = 120.
@@ -53,7 +53,7 @@ Partial Friend Class Form8
         End If
 
         If Text4.Text <> "" And Val(Text22.Text) > 0 Then
-            Dim font_size As Single = CSng(Val(Text22.Text))
+            Dim font_size As Single = Val(Text22.Text)
             roma = New Font("ＭＳ 明朝", font_size)
             pic_x = 120
             pic_y = 17 * 16
