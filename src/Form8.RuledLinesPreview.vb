@@ -25,10 +25,10 @@ Partial Friend Class Form8
         ' simply left out. And evaluates both sides, which does no harm here because Val does not
         ' throw.
         If IsNumeric(TMP_TXT1_POINT) And Val(TMP_TXT1_POINT) > 0 Then
-            Dim a As Single = Val(TMP_TXT1_POINT)
+            Dim fontsize As Single = Val(TMP_TXT1_POINT)
             ' The size is in points, the Font default unit, so the text height is not tied to the
             ' 16-pixel row.
-            Myfont = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
+            Myfont = New System.Drawing.Font("ＭＳ 明朝", fontsize, FontStyle.Regular)
             ' One column is 8 pixels and one row is 16, so column 10, row 3 puts the text's
             ' top-left corner at (80, 48).
             xs = Val(TMP_TXT1_COL) * col_x
@@ -40,9 +40,9 @@ Partial Friend Class Form8
         End If
 
         If IsNumeric(TMP_TXT2_POINT) And Val(TMP_TXT2_POINT) > 0 Then
-            Dim a As Single = Val(TMP_TXT2_POINT)
+            Dim fontsize As Single = Val(TMP_TXT2_POINT)
             Dim Myfont2 As System.Drawing.Font
-            Myfont2 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
+            Myfont2 = New System.Drawing.Font("ＭＳ 明朝", fontsize, FontStyle.Regular)
             xs = Val(TMP_TXT2_COL) * col_x
             YS = Val(TMP_TXT2_GYOU) * col_y
             g.DrawString(TMP_TXT2_TXT, Myfont2, MyBrush, xs, YS)
@@ -50,9 +50,9 @@ Partial Friend Class Form8
         End If
 
         If IsNumeric(TMP_TXT3_POINT) And Val(TMP_TXT3_POINT) > 0 Then
-            Dim a As Single = Val(TMP_TXT3_POINT)
+            Dim fontsize As Single = Val(TMP_TXT3_POINT)
             Dim Myfont3 As System.Drawing.Font
-            Myfont3 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
+            Myfont3 = New System.Drawing.Font("ＭＳ 明朝", fontsize, FontStyle.Regular)
             xs = Val(TMP_TXT3_COL) * col_x
             YS = Val(TMP_TXT3_GYOU) * col_y
             g.DrawString(TMP_TXT3_TXT, Myfont3, MyBrush, xs, YS)
@@ -60,27 +60,27 @@ Partial Friend Class Form8
         End If
 
         If IsNumeric(TMP_TXT4_POINT) And Val(TMP_TXT4_POINT) > 0 Then
-            Dim a As Single = Val(TMP_TXT4_POINT)
+            Dim fontsize As Single = Val(TMP_TXT4_POINT)
             Dim Myfont4 As System.Drawing.Font
-            Myfont4 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
+            Myfont4 = New System.Drawing.Font("ＭＳ 明朝", fontsize, FontStyle.Regular)
             xs = Val(TMP_TXT4_COL) * col_x
             YS = Val(TMP_TXT4_GYOU) * col_y
             g.DrawString(TMP_TXT4_TXT, Myfont4, MyBrush, xs, YS)
             Myfont4.Dispose()
         End If
         If IsNumeric(TMP_TXT5_POINT) And Val(TMP_TXT5_POINT) > 0 Then
-            Dim a As Single = Val(TMP_TXT5_POINT)
+            Dim fontsize As Single = Val(TMP_TXT5_POINT)
             Dim Myfont5 As System.Drawing.Font
-            Myfont5 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
+            Myfont5 = New System.Drawing.Font("ＭＳ 明朝", fontsize, FontStyle.Regular)
             xs = Val(TMP_TXT5_COL) * col_x
             YS = Val(TMP_TXT5_GYOU) * col_y
             g.DrawString(TMP_TXT5_TXT, Myfont5, MyBrush, xs, YS)
             Myfont5.Dispose()
         End If
         If IsNumeric(TMP_TXT6_POINT) And Val(TMP_TXT6_POINT) > 0 Then
-            Dim a As Single = Val(TMP_TXT6_POINT)
+            Dim fontsize As Single = Val(TMP_TXT6_POINT)
             Dim Myfont6 As System.Drawing.Font
-            Myfont6 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
+            Myfont6 = New System.Drawing.Font("ＭＳ 明朝", fontsize, FontStyle.Regular)
             xs = Val(TMP_TXT6_COL) * col_x
             YS = Val(TMP_TXT6_GYOU) * col_y
             g.DrawString(TMP_TXT6_TXT, Myfont6, MyBrush, xs, YS)
@@ -88,36 +88,36 @@ Partial Friend Class Form8
         End If
 
         If IsNumeric(TMP_TXT7_POINT) And Val(TMP_TXT7_POINT) > 0 Then
-            Dim a As Single = Val(TMP_TXT7_POINT)
+            Dim fontsize As Single = Val(TMP_TXT7_POINT)
             Dim Myfont7 As System.Drawing.Font
-            Myfont7 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
+            Myfont7 = New System.Drawing.Font("ＭＳ 明朝", fontsize, FontStyle.Regular)
             xs = Val(TMP_TXT7_COL) * col_x
             YS = Val(TMP_TXT7_GYOU) * col_y
             g.DrawString(TMP_TXT7_TXT, Myfont7, MyBrush, xs, YS)
             Myfont7.Dispose()
         End If
         If IsNumeric(TMP_TXT8_POINT) And Val(TMP_TXT8_POINT) > 0 Then
-            Dim a As Single = Val(TMP_TXT8_POINT)
+            Dim fontsize As Single = Val(TMP_TXT8_POINT)
             Dim Myfont8 As System.Drawing.Font
-            Myfont8 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
+            Myfont8 = New System.Drawing.Font("ＭＳ 明朝", fontsize, FontStyle.Regular)
             xs = Val(TMP_TXT8_COL) * col_x
             YS = Val(TMP_TXT8_GYOU) * col_y
             g.DrawString(TMP_TXT8_TXT, Myfont8, MyBrush, xs, YS)
             Myfont8.Dispose()
         End If
         If IsNumeric(TMP_TXT9_POINT) And Val(TMP_TXT9_POINT) > 0 Then
-            Dim a As Single = Val(TMP_TXT9_POINT)
+            Dim fontsize As Single = Val(TMP_TXT9_POINT)
             Dim Myfont9 As System.Drawing.Font
-            Myfont9 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
+            Myfont9 = New System.Drawing.Font("ＭＳ 明朝", fontsize, FontStyle.Regular)
             xs = Val(TMP_TXT9_COL) * col_x
             YS = Val(TMP_TXT9_GYOU) * col_y
             g.DrawString(TMP_TXT9_TXT, Myfont9, MyBrush, xs, YS)
             Myfont9.Dispose()
         End If
         If IsNumeric(TMP_TXT10_POINT) And Val(TMP_TXT10_POINT) > 0 Then
-            Dim a As Single = Val(TMP_TXT10_POINT)
+            Dim fontsize As Single = Val(TMP_TXT10_POINT)
             Dim Myfont10 As System.Drawing.Font
-            Myfont10 = New System.Drawing.Font("ＭＳ 明朝", a, FontStyle.Regular)
+            Myfont10 = New System.Drawing.Font("ＭＳ 明朝", fontsize, FontStyle.Regular)
             xs = Val(TMP_TXT10_COL) * col_x
             YS = Val(TMP_TXT10_GYOU) * col_y
             g.DrawString(TMP_TXT10_TXT, Myfont10, MyBrush, xs, YS)

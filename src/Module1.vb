@@ -872,7 +872,7 @@ end1:
         ' Fixed layout that ignores the configured positions and sizes. Text is size 10, callsign
         ' boxes 20, and the "TO RADIO" heading 12. It prints the "NO" label but no number, and the
         ' counter does not advance.
-        Dim tms_x As Short
+        Dim font_size As Short
 
         Printer.PaperSize = DMPAPER_JAPANESE_POSTCARD
         Printer.Orientation = 1
@@ -880,28 +880,28 @@ end1:
         Printer.FontSize = 12
         Printer.FontBold = True
 
-        tms_x = 10
-        Call Locate(5, 15, INF_CALL, tms_x)
-        Call Locate(5, 16, INF_ZIP, tms_x)
-        Call Locate(13, 16, INF_ADR1, tms_x)
+        font_size = 10
+        Call Locate(5, 15, INF_CALL, font_size)
+        Call Locate(5, 16, INF_ZIP, font_size)
+        Call Locate(13, 16, INF_ADR1, font_size)
         If INF_ADR2 <> "" Then
-            Call Locate(15, 17, INF_ADR2, tms_x)
+            Call Locate(15, 17, INF_ADR2, font_size)
         End If
-        Call Locate(15, 15, INF_NAME, tms_x)
-        Call Locate(5, 7, INF_RIG, tms_x)
-        Call Locate(5, 8, INF_ANT1, tms_x)
+        Call Locate(15, 15, INF_NAME, font_size)
+        Call Locate(5, 7, INF_RIG, font_size)
+        Call Locate(5, 8, INF_ANT1, font_size)
         If INF_ANT2 <> "" Then
-            Call Locate(5, 9, INF_ANT2, tms_x)
+            Call Locate(5, 9, INF_ANT2, font_size)
         End If
         If INF_RMKS1 <> "" Then
-            Call Locate(5, 10, INF_RMKS1, tms_x)
+            Call Locate(5, 10, INF_RMKS1, font_size)
         End If
         If INF_RMKS2 <> "" Then
-            Call Locate(5, 11, INF_RMKS2, tms_x)
+            Call Locate(5, 11, INF_RMKS2, font_size)
         End If
 
         If YOU_CALL <> "" Then
-            Call Locate(3, 3, YOU_CALL, tms_x)
+            Call Locate(3, 3, YOU_CALL, font_size)
             Call Locate(18, 2, Mid(YOU_CALL, 1, 1), 20)
             Call Locate(22, 2, Mid(YOU_CALL, 2, 1), 20)
             Call Locate(26, 2, Mid(YOU_CALL, 3, 1), 20)
@@ -911,47 +911,47 @@ end1:
         End If
 
         If YOU_YMD <> "" Then
-            Call Locate(5, 6, YOU_YMD, tms_x)
+            Call Locate(5, 6, YOU_YMD, font_size)
         End If
         If YOU_ST <> "" Then
-            Call Locate(16, 6, YOU_ST, tms_x)
+            Call Locate(16, 6, YOU_ST, font_size)
         End If
 
         If YOU_SAT <> "" Then
             ' Row 5.4 is 1296 twips, the height of the second ruled line below.
-            Call Locate(30, 5.4, YOU_SAT, tms_x)
+            Call Locate(30, 5.4, YOU_SAT, font_size)
         End If
 
         If YOU_SEND_FREQ <> "" Then
             ' Format gives two decimals, so 145.8 becomes 145.80.
-            Call Locate(37, 6, VB6.Format(YOU_SEND_FREQ, "###.00"), tms_x)
+            Call Locate(37, 6, VB6.Format(YOU_SEND_FREQ, "###.00"), font_size)
         End If
 
         If YOU_SEND_TYPE <> "" Then
-            Call Locate(30, 6, YOU_SEND_TYPE, tms_x)
+            Call Locate(30, 6, YOU_SEND_TYPE, font_size)
         End If
         If YOU_RECIVE_FREQ <> "" Then
             If YOU_SAT <> "" Then
-                Call Locate(37, 5.4, VB6.Format(YOU_RECIVE_FREQ, "###.00"), tms_x)
+                Call Locate(37, 5.4, VB6.Format(YOU_RECIVE_FREQ, "###.00"), font_size)
             End If
         End If
         If YOU_S_RST <> "" Then
-            Call Locate(26, 6, YOU_S_RST, tms_x)
+            Call Locate(26, 6, YOU_S_RST, font_size)
         End If
         If YOU_POWER <> "" Then
-            Call Locate(35, 7, YOU_POWER, tms_x)
+            Call Locate(35, 7, YOU_POWER, font_size)
         End If
 
         If INF_KEISEN = "1" Then
-            Call Locate(0, 0, "NO", tms_x)
+            Call Locate(0, 0, "NO", font_size)
             Call Locate(15, 0, "TO  RADIO", 12)
-            Call Locate(0, 1, "Confirming Our QSO", tms_x)
-            Call Locate(0, 12, "TNX  FB  QSO.  PSE QSL TNX.  Via JARL/Direct", tms_x)
-            Call Locate(0, 10, "RMKS", tms_x)
-            Call Locate(0, 8, "ANT", tms_x)
-            Call Locate(0, 7, "RIG", tms_x)
-            Call Locate(30, 7, "INPUT       W", tms_x)
-            Call Locate(9, 4.5, "DATE     JST/UTC   RST   2WAY   MHZ", tms_x)
+            Call Locate(0, 1, "Confirming Our QSO", font_size)
+            Call Locate(0, 12, "TNX  FB  QSO.  PSE QSL TNX.  Via JARL/Direct", font_size)
+            Call Locate(0, 10, "RMKS", font_size)
+            Call Locate(0, 8, "ANT", font_size)
+            Call Locate(0, 7, "RIG", font_size)
+            Call Locate(30, 7, "INPUT       W", font_size)
+            Call Locate(9, 4.5, "DATE     JST/UTC   RST   2WAY   MHZ", font_size)
             With Printer
                 'Printer のスケールをtwip単位に変更
                 .ScaleMode = 1
