@@ -34,9 +34,8 @@ Partial Friend Class Form8
     End Sub
 
     Private Sub Check2_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check2.CheckStateChanged
-        ' CheckState 1 is Checked. The indeterminate state (2) counts as off here, and
-        ' Command3_Click also skips the grid for it.
-        If Check2.CheckState = 1 Then
+        ' The indeterminate state counts as off here, and Command3_Click also skips the grid for it.
+        If Check2.CheckState = System.Windows.Forms.CheckState.Checked Then
             Call MESH_ON()
         Else
             Call MESH_OFF()
@@ -88,13 +87,13 @@ Partial Friend Class Form8
         If (Option1.Checked = True) Then
             Call jikyoku_disp()
             Call aitekyoku_disp()
-            If Check1.CheckState = 1 Then Call KEISEN_DISP()
+            If Check1.CheckState = System.Windows.Forms.CheckState.Checked Then Call KEISEN_DISP()
         Else
             Call SAMPLE_DISP()
-            If Check1.CheckState = 1 Then Call SAMPLE_KEISEN_DISP()
+            If Check1.CheckState = System.Windows.Forms.CheckState.Checked Then Call SAMPLE_KEISEN_DISP()
         End If
 
-        If Check2.CheckState = 1 Then Call Me.mesh_disp()
+        If Check2.CheckState = System.Windows.Forms.CheckState.Checked Then Call Me.mesh_disp()
         ' Repaints once, after every drawing step has finished.
         Picture1.Refresh()
     End Sub

@@ -479,7 +479,7 @@ Partial Friend Class Form8
         INF_RMKS2_POINT = Val(Text40.Text)
 
         ' Any state other than Unchecked, including Indeterminate, saves "1".
-        If Check1.CheckState = 0 Then
+        If Check1.CheckState = System.Windows.Forms.CheckState.Unchecked Then
             INF_KEISEN = "0"
         Else
             INF_KEISEN = "1"
