@@ -222,7 +222,6 @@ Friend Class Form10
 
         Dim ret As String
         Dim sat_ct As Short
-        Dim sat_st As Short
 
 
         ' Holds up to 101 names, indexes 0 to 100.
@@ -267,9 +266,7 @@ Friend Class Form10
 
 
             If sat_ct > 0 Then
-                st_cnt = 0
-                sat_st = sat_ct - 1
-                For st_cnt = 0 To sat_st
+                For st_cnt = 0 To sat_ct - 1
                     ' INI names are appended after the names set in the designer.
                     Combo8.Items.Add((sat(st_cnt)))
                 Next st_cnt
