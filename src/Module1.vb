@@ -313,6 +313,7 @@ Module Module1
     Public TMP_TXT10_COL As Single
     Public TMP_TXT10_POINT As Short
 
+    ' One cell of the card preview in Form8: a column is col_x pixels wide, a row col_y high.
     Public Const col_x As Short = 8
     Public Const col_y As Short = 16
 
